@@ -1,0 +1,62 @@
+Partial Class BAL_Editor
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TextBoxCFBL As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxCFBR As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBoxCFBL As System.Windows.Forms.ComboBox
+    Friend WithEvents CheckBoxFBL As System.Windows.Forms.CheckBox
+    Friend WithEvents ComboBoxCFBR As System.Windows.Forms.ComboBox
+    Friend WithEvents CheckBoxFBR As System.Windows.Forms.CheckBox
+    Friend WithEvents ComboBoxCUS As System.Windows.Forms.ComboBox
+    Friend WithEvents Label425 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxBoots As System.Windows.Forms.ComboBox
+    Friend WithEvents CheckBoxGloves As System.Windows.Forms.CheckBox
+    Friend WithEvents LabelGloves As System.Windows.Forms.Label
+    Friend WithEvents CheckBoxUndershort As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxTape As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox91 As System.Windows.Forms.GroupBox
+    Friend WithEvents ComboBoxScanFaceFile As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxSpecialHair As System.Windows.Forms.ComboBox
+    Friend WithEvents Label550 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxSpecialFace As System.Windows.Forms.ComboBox
+    Friend WithEvents Label549 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxBinHair As System.Windows.Forms.TextBox
+    Friend WithEvents Label498 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxBinFace As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxActivation2 As System.Windows.Forms.TextBox
+    Friend WithEvents ButtonFacesRelink As System.Windows.Forms.Button
+    Friend WithEvents CheckBoxSpecialHair As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxSpecialFace As System.Windows.Forms.CheckBox
+    Friend WithEvents Label406 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxFaceMode As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBoxActivation As System.Windows.Forms.TextBox
+    Friend WithEvents Label401 As System.Windows.Forms.Label
+    Friend WithEvents Label402 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox154 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label848 As System.Windows.Forms.Label
+    Friend WithEvents Label849 As System.Windows.Forms.Label
+    Friend WithEvents Label846 As System.Windows.Forms.Label
+    Friend WithEvents Label847 As System.Windows.Forms.Label
+    Friend WithEvents Label845 As System.Windows.Forms.Label
+    Friend WithEvents Label844 As System.Windows.Forms.Label
+    Friend WithEvents NUDPt6 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUDPt5 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUDPt4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUDPt3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUDPt2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUDPt1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown5 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown6 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown7 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown8 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown9 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown10 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown11 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown12 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown13 As System.Windows.Forms.NumericUpDown
+
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class FIFAtoPES
+    Inherits System.Windows.Forms.Form
+
+End Class

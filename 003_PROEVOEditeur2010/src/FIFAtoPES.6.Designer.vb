@@ -1,0 +1,64 @@
+Partial Class FIFAtoPES
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TextBoxJumping As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxNaturalFitness As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxPace As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxStamina As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxStrength As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxLeftFoot As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxRightFoot As System.Windows.Forms.TextBox
+    Friend WithEvents BtnLoadFMDatabase903 As System.Windows.Forms.Button
+    Friend WithEvents OpenFileDialog1 As OpenFileDialog
+    Friend WithEvents GroupBox7 As GroupBox
+    Friend WithEvents GroupBox8 As GroupBox
+    Friend WithEvents Label170 As Label
+    Friend WithEvents Label171 As Label
+    Friend WithEvents Label172 As Label
+    Friend WithEvents Label173 As Label
+    Friend WithEvents Label174 As Label
+    Friend WithEvents Label175 As Label
+    Friend WithEvents Label176 As Label
+    Friend WithEvents Label75 As Label
+    Friend WithEvents Label76 As Label
+    Friend WithEvents Label77 As Label
+    Friend WithEvents Label78 As Label
+    Friend WithEvents Label166 As Label
+    Friend WithEvents Label167 As Label
+    Friend WithEvents Label168 As Label
+    Friend WithEvents Label169 As Label
+    Friend WithEvents Label71 As Label
+    Friend WithEvents Label72 As Label
+    Friend WithEvents Label73 As Label
+    Friend WithEvents Label74 As Label
+    Friend WithEvents Label69 As Label
+    Friend WithEvents Label70 As Label
+    Friend WithEvents Label65 As Label
+    Friend WithEvents Label62 As Label
+    Friend WithEvents GroupBox9 As System.Windows.Forms.GroupBox
+    Friend WithEvents NUDPrecPiedFai As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUDEndu As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUDFrPiedFai As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUDPrecTir As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUDVitPasLg As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUDJeuEquipe As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUDTechGB As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUDMental As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUDPrecPasLg As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUDVitPasCt As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUDPrecPasCt As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUDAgres As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUDTech As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUDDetente As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUDTete As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUDEffet As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUDPrecCF As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUDTechTir As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUDPuisTir As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUDVitDrib As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUDPrecDrib As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUDAgilite As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUDReac As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NUDAccel As System.Windows.Forms.NumericUpDown
+
+End Class
