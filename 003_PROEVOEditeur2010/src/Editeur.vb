@@ -1,0 +1,3 @@
+Public Class Editeur
+
+End Class
