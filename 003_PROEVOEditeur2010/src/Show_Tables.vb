@@ -1,0 +1,3 @@
+Public Class Show_Tables
+
+End Class
