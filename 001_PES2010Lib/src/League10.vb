@@ -22,18 +22,17 @@ Public Class League10
     End Property
     Public Property ActivationName() As Boolean
         Get
-            ' Only 2 and 0 are recognised. Any other byte reads as False, the Boolean default when
-            ' no Return runs.
+            ' Only 2 reads as True; 0 and any other byte read as False.
             If LeagueData(152) = &H2 Then
                 Return True
-            ElseIf LeagueData(152) = &H0 Then
+            Else
                 Return False
             End If
         End Get
         Set(ByVal value As Boolean)
-            ' The byte changes only when it is currently 0 or 2; any other value is left as it
-            ' was.
-            If value = True And LeagueData(152) = &H0 Then
+            ' True always stores 2. False clears only a 2; any other value already reads False
+            ' and is left as it was.
+            If value = True Then
                 LeagueData(152) = &H2
             ElseIf value = False And LeagueData(152) = &H2 Then
                 LeagueData(152) = &H0

@@ -19,8 +19,8 @@ Public Class Other10_DB
             Return vv
         End Get
         Set(ByVal value As String)
-            ' Plain digits are read as decimal; hex needs the &H prefix.
-            OtherData(0) = value
+            ' Read as hex, like the getter, so "1A" stores 26.
+            OtherData(0) = Convert.ToByte(value, 16)
         End Set
     End Property
 End Class

@@ -17,9 +17,8 @@ Public Class Other10_OF
             Return vv
         End Get
         Set(ByVal value As String)
-            ' The string is converted as a number, so "26" stores 26. Hex input needs the &H
-            ' prefix, as in "&H1A".
-            OtherData(2) = value
+            ' Read as hex, like the getter, so "1A" stores 26.
+            OtherData(2) = Convert.ToByte(value, 16)
         End Set
     End Property
 End Class

@@ -32,9 +32,9 @@ Public Class League09OF2
             End If
         End Get
         Set(ByVal value As Boolean)
-            ' The byte changes only from 00 to 02 or from 02 to 00. Any other value is left as
-            ' found.
-            If value And (LeagueData2(152) = &H0) Then
+            ' True always stores 02. False clears only 02; any other value already reads False
+            ' and is left as found.
+            If value Then
                 LeagueData2(152) = &H2
 
             ElseIf Not (value) And (LeagueData2(152) = &H2) Then

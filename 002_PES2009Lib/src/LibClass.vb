@@ -1026,7 +1026,7 @@ Public Class Other09
             Return Hex(OtherData(2))
         End Get
         Set(ByVal Value As String)
-            OtherData(2) = Value
+            OtherData(2) = Convert.ToByte(Value, 16)
         End Set
     End Property
 End Class
@@ -1092,15 +1092,14 @@ Public Class League09
     ' 153
     Public Property ActivationName() As Boolean
         Get
-            ' A value of 2 means active and 0 means inactive. Any other value falls through
-            ' both tests, and the getter returns the Boolean default, False.
+            ' A value of 2 means active; 0 and any other value read as inactive.
             If LeagueData(152) = 2 Then Return True
-            If LeagueData(152) = 0 Then Return False
+            Return False
         End Get
         Set(ByVal Value As Boolean)
-            ' Only the two known values are switched. A byte holding anything other than 0 or
-            ' 2 is never changed by this setter, whatever Value is.
-            If Value = True And LeagueData(152) = 0 Then LeagueData(152) = 2
+            ' True always stores 2. False clears only a 2; any other value already reads False
+            ' and is left as it was.
+            If Value = True Then LeagueData(152) = 2
             If Value = False And LeagueData(152) = 2 Then LeagueData(152) = 0
         End Set
     End Property

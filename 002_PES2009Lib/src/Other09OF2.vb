@@ -16,7 +16,7 @@ Public Class Other09OF2
             Return Hex(OtherData2(2))
         End Get
         Set(ByVal value As String)
-            OtherData2(2) = value
+            OtherData2(2) = Convert.ToByte(value, 16)
         End Set
     End Property
 

@@ -1246,13 +1246,13 @@ Public Class Player09OF2
             favouredsideOF = Me.playerData2(145) \ 64
             ' Left and Right are stored relative to the stronger foot: the same side writes 0 and
             ' the other side 64. Both writes 128. Nothing and unknown strings change nothing.
-            If FootNoraml = 0 And value = "Right" Then
+            If FooyPosition = 0 And value = "Right" Then
                 Me.playerData2(145) = Me.playerData2(145) - favouredsideOF * 64 + 0
-            ElseIf FootNoraml = 1 And value = "Right" Then
+            ElseIf FooyPosition = 1 And value = "Right" Then
                 Me.playerData2(145) = Me.playerData2(145) - favouredsideOF * 64 + 64
-            ElseIf FootNoraml = 1 And value = "Left" Then
+            ElseIf FooyPosition = 1 And value = "Left" Then
                 Me.playerData2(145) = Me.playerData2(145) - favouredsideOF * 64 + 0
-            ElseIf FootNoraml = 0 And value = "Left" Then
+            ElseIf FooyPosition = 0 And value = "Left" Then
                 Me.playerData2(145) = Me.playerData2(145) - favouredsideOF * 64 + 64
             ElseIf value = "Both" Then
                 Me.playerData2(145) = Me.playerData2(145) - favouredsideOF * 64 + 128
@@ -2005,9 +2005,9 @@ Public Class Player09OF2
 
     Public Property FlipFlap() As Boolean
         Get
-            ' Tests byte 149 \ 64, so bit 7 alone also reads True. The setter adds or removes 64.
+            ' Bit 6 of byte 149, i.e. (byte Mod 128) \ 64. The setter adds or removes 64.
             Dim FlipFlepOF As Integer
-            FlipFlepOF = Me.playerData2(149) \ 64
+            FlipFlepOF = (Me.playerData2(149) Mod 128) \ 64
             If FlipFlepOF > 0 Then
                 Return True
             Else
@@ -2016,7 +2016,7 @@ Public Class Player09OF2
         End Get
         Set(ByVal value As Boolean)
             Dim FlipFlepOF As Integer
-            FlipFlepOF = Me.playerData2(149) \ 64
+            FlipFlepOF = (Me.playerData2(149) Mod 128) \ 64
             If value = True And FlipFlepOF < 1 Then
                 Me.playerData2(149) += 64
             ElseIf value = False And FlipFlepOF > 0 Then
@@ -2026,13 +2026,13 @@ Public Class Player09OF2
     End Property
 
     ''' <summary>
-    ''' Uses the same \ 64 test on byte 151. The lower bits of that byte hold One_Footed_Roulette
-    ''' (8), Classical_Roulette (4) and Special_Curling_Shot (2).
+    ''' Bit 6 of byte 151, with the same (byte Mod 128) \ 64 test. The lower bits of that byte
+    ''' hold One_Footed_Roulette (8), Classical_Roulette (4) and Special_Curling_Shot (2).
     ''' </summary>
     Public Property CR7() As Boolean
         Get
             Dim CR7OF As Integer
-            CR7OF = Me.playerData2(151) \ 64
+            CR7OF = (Me.playerData2(151) Mod 128) \ 64
             If CR7OF > 0 Then
                 Return True
             Else
@@ -2041,7 +2041,7 @@ Public Class Player09OF2
         End Get
         Set(ByVal value As Boolean)
             Dim CR7OF As Integer
-            CR7OF = Me.playerData2(151) \ 64
+            CR7OF = (Me.playerData2(151) Mod 128) \ 64
             If value = True And CR7OF < 1 Then
                 Me.playerData2(151) += 64
             ElseIf value = False And CR7OF > 0 Then
@@ -2296,8 +2296,8 @@ Public Class Player09OF2
     End Property
     ''' <summary>
     ''' Derived from byte 159 (Activation) and byte 211 (ActivationDefault). True only for codes
-    ''' 81-88, 97-104, 209-216 and 225-232 with byte 211 below 32. Any pair not listed runs off the
-    ''' end of Get, and the property then returns False.
+    ''' 81-88, 97-104, 209-216 and 225-232 with byte 211 below 32. Any pair not listed returns
+    ''' False.
     ''' </summary>
     Public Property HasLinkedHair() As Boolean
 
@@ -2336,12 +2336,16 @@ Public Class Player09OF2
             ElseIf hairOF >= 225 And hairOF <= 232 And Origin >= 0 And Origin < 32 Then
                 Return True   'Scanned Faces (With Separate Hair) (Add-On)
             End If
-
+            Return False
         End Get
         Set(ByVal Value As Boolean)
-            ' Does not touch playerData2. It only stores HasLinkedHair2 for the FaceMode setter,
-            ' so reading back right after a set can give a different value.
+            ' Kept in HasLinkedHair2 for the FaceMode setter. A Special or Scan face has a variant
+            ' with separate hair 64 codes higher (17 and 81, 33 and 97, 145 and 209, 161 and 225),
+            ' so byte 159 moves to it or back. Default and Build faces have none.
             HasLinkedHair2 = Value
+            If Value <> HasLinkedHair And (FaceMode = "Special" Or FaceMode = "Scan") Then
+                Me.playerData2(159) += If(Value, 64, -64)
+            End If
         End Set
     End Property
 
@@ -2372,7 +2376,7 @@ Public Class Player09OF2
     End Property
     ''' <summary>
     ''' True only for codes 17-24, 81-88, 145-152 and 209-216 with byte 211 below 32. Every other
-    ''' pair returns False, either explicitly or by running off the end of Get.
+    ''' pair returns False.
     ''' </summary>
     Public Property HasLinkedFace() As Boolean
 
@@ -2411,11 +2415,14 @@ Public Class Player09OF2
                 Return False  'Scanned Faces (With Separate Hair) (Add-On)
 
             End If
+            Return False
         End Get
         Set(ByVal Value As Boolean)
-            ' Only stores HasLinkedFace2 for the FaceMode setter; byte 159 and byte 211 are left
-            ' as they are.
+            ' Kept in HasLinkedFace2 for the FaceMode setter, whose own rules then link the face
+            ' (Special) or take a Special face back to its Build code.
             HasLinkedFace2 = Value
+            If Value And Not HasLinkedFace Then FaceMode = "Special"
+            If Not Value And HasLinkedFace Then FaceMode = "Build"
         End Set
     End Property
 
