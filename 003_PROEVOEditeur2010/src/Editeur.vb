@@ -177,4 +177,8 @@ Public Class Editeur
     Public Sub BeforeDecompress(ByVal path As String)
     End Sub
 
+    Private Sub FIFAtoPESToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles FIFAtoPESToolStripMenuItem.Click, FMtoPESToolStripMenuItem.Click
+        If sender Is FIFAtoPESToolStripMenuItem Then FIFAtoPES.Show() Else FMtoPES.Show()
+    End Sub
+
 End Class

@@ -7,7 +7,7 @@ Partial Public Class FIFAtoPES
 
 #Region "Bouton Load DB"
 
-    Private Sub BtnLoadFMDatabase903_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnLoadFMDatabase903.Click
+    Private Sub BtnLoadFMDatabase903_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnLoadFMDatabase903.Click, BtnLoadFMDatabase902.Click
         ' The ListView below is filled straight from the database file, while the background
         ' worker builds DataSet1, which every sort, filter and search in this form reads.
         Dim PathToFile As String = System.Windows.Forms.Application.StartupPath & "\FIFA\bdd_fifa.mdb"
@@ -18,6 +18,7 @@ Partial Public Class FIFAtoPES
         End If
         ' RunWorkerAsync throws while the worker is still busy, so this button must not be clicked
         ' again before RunWorkerCompleted has run.
+        ParamConnexion = "Provider=Microsoft.Jet.OLEDB.4.0;Data source=" & PathToFile
         BackgroundWorker1.RunWorkerAsync()
         ListView1.Items.Clear()
 
@@ -27,7 +28,7 @@ Partial Public Class FIFAtoPES
         Dialog1.Show()
 
         ' Chargement des joueurs dans la Listview
-        Dim cn As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data source=" & PathToFile)
+        Dim cn As New System.Data.OleDb.OleDbConnection(ParamConnexion)
         Dim cmd As OleDbCommand = cn.CreateCommand
         Dim cmd2 As OleDbCommand = cn.CreateCommand
         Dim cmd3 As OleDbCommand = cn.CreateCommand

@@ -579,8 +579,8 @@ Partial Public Class FIFAtoPES
     Private Sub NUDTete_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NUDTete.ValueChanged
         Dim TeteS As String
         Dim TeteI As Integer
-        Me.NUDDetente.Minimum = 1
-        Me.NUDDetente.Maximum = 99
+        Me.NUDTete.Minimum = 1
+        Me.NUDTete.Maximum = 99
         ' Value is a Decimal passed through text, so Integer.Parse needs whole-number text here
         ' too.
         TeteS = Me.NUDTete.Value
@@ -599,8 +599,7 @@ Partial Public Class FIFAtoPES
     End Sub
 
     ''' <summary>
-    ''' Same 1..99 clamp and colour bands as NUDAttaque_ValueChanged. Its limits are also set from
-    ''' the NUDTete handler, so a change to NUDTete can clamp this control and raise this event.
+    ''' Same 1..99 clamp and colour bands as NUDAttaque_ValueChanged.
     ''' </summary>
     Private Sub NUDDetente_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NUDDetente.ValueChanged
         Dim DetenteS As String

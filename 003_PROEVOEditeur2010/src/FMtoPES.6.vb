@@ -6,21 +6,22 @@ Partial Public Class FMtoPES
 
 
 #Region "FM"
-    Private Sub FMtoPES_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FMtoPES_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Text = "PEES | FM to PES Converter " & ModuleBase.FMTOPES_Converter_Version
     End Sub
 
  'FM09DB 901 :
- Private Sub BtnLoadFMDatabase903_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnLoadFMDatabase903.Click
+ Private Sub BtnLoadFMDatabase903_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnLoadFMDatabase903.Click, BtnLoadFMDatabase902.Click
 
 
         Dim FM903database As String
         FM903database = Application.StartupPath & "\FM09\FM09DB9.0.3.mdb"
+        If sender Is BtnLoadFMDatabase902 Then FM903database = Application.StartupPath & "\FM09\FM09DB9.0.2.mdb"
 
         If My.Computer.FileSystem.FileExists(FM903database) Then
 
         Else
-            MessageBox.Show("FM09DB9.0.3.mdb file is missing !" & vbCrLf & _
+            MessageBox.Show(IO.Path.GetFileName(FM903database) & " file is missing !" & vbCrLf & _
                 "You have to download it on evo-web forum !", _
                 "File missing !", _
                 MessageBoxButtons.OK, _
@@ -31,6 +32,7 @@ Partial Public Class FMtoPES
 
         ' The worker fills DataSet1 on a background thread while the loop below fills ListView1
         ' through its own reader, so the same file is opened by two connections at once.
+        ParamConnexion = "Provider=Microsoft.Jet.OLEDB.4.0;Data source=" & FM903database
         BackgroundWorker1.RunWorkerAsync()
 
  
@@ -48,8 +50,7 @@ Partial Public Class FMtoPES
         ' * INFO : http://www.databasedev.co.uk/vb_db_connection.html 
 
 
-        Dim connection As New Data.OleDb.OleDbConnection( _
-             "Provider=Microsoft.Jet.OLEDB.4.0;Data source=" & FM903database)
+        Dim connection As New Data.OleDb.OleDbConnection(ParamConnexion)
 
         Dim read_data As Data.OleDb.OleDbCommand = connection.CreateCommand()
 
@@ -351,10 +352,8 @@ Partial Public Class FMtoPES
 
         For i = 0 To fin - 1
 
-            If i > 0 Then
-                If Not vuetriee3(i)("Nationality").ToString = vuetriee3(i - 1)("Nationality").ToString Then
-                    ComboSelec.Items.Add(vuetriee3(i)("Nationality").ToString)
-                End If
+            If i = 0 OrElse Not vuetriee3(i)("Nationality").ToString = vuetriee3(i - 1)("Nationality").ToString Then
+                ComboSelec.Items.Add(vuetriee3(i)("Nationality").ToString)
             End If
 
         Next
@@ -378,13 +377,11 @@ Partial Public Class FMtoPES
 
         For i = 0 To fin - 1
 
-            If i > 0 Then
-                If Not vuetriee2(i)("Club").ToString = vuetriee2(i - 1)("Club").ToString Then
-                    ComboSelec.Items.Add(vuetriee2(i)("Club").ToString)
+            If i = 0 OrElse Not vuetriee2(i)("Club").ToString = vuetriee2(i - 1)("Club").ToString Then
+                ComboSelec.Items.Add(vuetriee2(i)("Club").ToString)
 
 
 
-                End If
             End If
 
         Next 

@@ -606,8 +606,8 @@ Partial Public Class FMtoPES
     ''' white.
     ''' </summary>
     Private Sub NUDTete_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NUDTete.ValueChanged
-        Me.NUDDetente.Minimum = 1
-        Me.NUDDetente.Maximum = 99
+        Me.NUDTete.Minimum = 1
+        Me.NUDTete.Maximum = 99
         Dim ab As String = Me.NUDTete.Value
         Dim couleur As Integer = Integer.Parse(ab)
 
