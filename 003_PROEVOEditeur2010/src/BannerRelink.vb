@@ -7,7 +7,6 @@ Public Class BannerRelink
         InitializeComponent()
 
         ' Ajoutez une initialisation quelconque après l'appel InitializeComponent().
-        AddHandler listViewEx1.SubItemClicked, AddressOf listViewEx1_SubItemClicked
 
     End Sub
 
@@ -23,6 +22,12 @@ Public Class BannerRelink
         ' Array positions match list columns. Columns 0 to 2 hold placeholders and are never
         ' edited.
         Editors = New Control() {Me.TextBoxSlot, Me.TextBoxSlot, Me.TextBoxSlot, Me.ComboBoxSlot, Me.ComboBoxBanners}
+
+        ' The banner slots of unnamed_2306.bin, named as in Editeur.ComboBox29; without that file, the
+        ' 256 a SlotFlag byte can hold.
+        For i As Integer = 0 To If(Editeur.nbFile2306 > 0, Editeur.nbFile2306, 256) - 1
+            ComboBoxSlot.Items.Add("Slot " & i)
+        Next
 
         AfficherAllListBanners()
 

@@ -177,4 +177,13 @@ Public Class Editeur
     Public Sub BeforeDecompress(ByVal path As String)
     End Sub
 
+    Private Sub BannersRelinkToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BannersRelinkToolStripMenuItem.Click
+        ' Both relinkers work on the loaded teams, Chants Relink on the one selected.
+        If ListTeam.Items.Count > 0 Then BannerRelink.Show()
+    End Sub
+
+    Private Sub ChantsRelinkToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChantsRelinkToolStripMenuItem.Click
+        If ListTeam.SelectedIndex >= 0 Then ChantsRelink.ShowDialog()
+    End Sub
+
 End Class
