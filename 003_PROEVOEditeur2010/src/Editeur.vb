@@ -181,4 +181,13 @@ Public Class Editeur
         If sender Is FIFAtoPESToolStripMenuItem Then FIFAtoPES.Show() Else FMtoPES.Show()
     End Sub
 
+    Private Sub BannersRelinkToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BannersRelinkToolStripMenuItem.Click
+        ' Both relinkers work on the loaded teams, Chants Relink on the one selected.
+        If ListTeam.Items.Count > 0 Then BannerRelink.Show()
+    End Sub
+
+    Private Sub ChantsRelinkToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChantsRelinkToolStripMenuItem.Click
+        If ListTeam.SelectedIndex >= 0 Then ChantsRelink.ShowDialog()
+    End Sub
+
 End Class
