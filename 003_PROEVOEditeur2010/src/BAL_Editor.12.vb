@@ -27,7 +27,7 @@ Partial Public Class BAL_Editor
 
     '*******************************
 
-    Private Sub CheckBoxReflexe_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CheckBoxReflexe_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxReflexe.CheckedChanged
 
         ' Every card handler below follows this shape: the ticked branch adds one to Count_Cards
         ' and the cleared branch takes one away. The pair stays balanced because CheckedChanged is
@@ -75,7 +75,7 @@ Partial Public Class BAL_Editor
 
     '*******************************
 
-    Private Sub CheckBoxPasseur_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CheckBoxPasseur_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxPasseur.CheckedChanged
 
         ' Icon on Label73, marker Label589.
         If CheckBoxPasseur.Checked Then
@@ -107,7 +107,7 @@ Partial Public Class BAL_Editor
 
     '*******************************
 
-    Private Sub CheckBoxBut1vs1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CheckBoxBut1vs1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxBut1vs1.CheckedChanged
 
         ' Icon on Label71, marker Label587.
         If CheckBoxBut1vs1.Checked Then
@@ -139,7 +139,7 @@ Partial Public Class BAL_Editor
 
     '*******************************
 
-    Private Sub CheckBoxTirPenalty_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CheckBoxTirPenalty_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxTirPenalty.CheckedChanged
 
         ' Icon on Label77, marker Label581.
         If CheckBoxTirPenalty.Checked Then
@@ -361,7 +361,7 @@ Partial Public Class BAL_Editor
 
     '*******************************
 
-    Private Sub CheckBoxGBTab_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CheckBoxGBTab_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxGBTab.CheckedChanged
 
         ' Icon on Label172, marker Label596.
         If CheckBoxGBTab.Checked Then
@@ -393,7 +393,7 @@ Partial Public Class BAL_Editor
 
     '*******************************
 
-    Private Sub CheckBoxGB1vs1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CheckBoxGB1vs1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxGB1vs1.CheckedChanged
 
         ' Icon on Label171, marker Label598.
         If CheckBoxGB1vs1.Checked Then
@@ -425,7 +425,7 @@ Partial Public Class BAL_Editor
 
     '*******************************
 
-    Private Sub CheckBoxToucheLg_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CheckBoxToucheLg_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxToucheLg.CheckedChanged
 
         ' Icon on Label170, marker Label603.
         If CheckBoxToucheLg.Checked Then
@@ -457,7 +457,7 @@ Partial Public Class BAL_Editor
 
     '*******************************
 
-    Private Sub CheckBoxCrossOverTurn_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CheckBoxCrossOverTurn_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxCrossOverTurn.CheckedChanged
 
         ' Icon on Label768, marker Label905.
         If CheckBoxCrossOverTurn.Checked Then
@@ -489,7 +489,7 @@ Partial Public Class BAL_Editor
 
     '*******************************
 
-    Private Sub CheckBoxElastico_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CheckBoxElastico_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxElastico.CheckedChanged
 
         ' Icon on Label769, marker Label907.
         If CheckBoxElastico.Checked Then
@@ -521,7 +521,7 @@ Partial Public Class BAL_Editor
 
     '*******************************
 
-    Private Sub CheckBoxCruyffTurn_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CheckBoxCruyffTurn_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxCruyffTurn.CheckedChanged
 
         ' Icon on Label773, marker Label910.
         If CheckBoxCruyffTurn.Checked Then
@@ -553,7 +553,7 @@ Partial Public Class BAL_Editor
 
     '*******************************
 
-    Private Sub CheckBoxClassicalRoulette_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CheckBoxClassicalRoulette_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxMarseilleRoulette.CheckedChanged
 
         ' This handler reads and restyles CheckBoxMarseilleRoulette rather than a box named after
         ' the handler, so that box's state alone decides which branch runs. Icon on Label771,
@@ -587,7 +587,7 @@ Partial Public Class BAL_Editor
 
     '*******************************
 
-    Private Sub CheckBoxOneFootedRoulette_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CheckBoxOneFootedRoulette_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxOneFootedRoulette.CheckedChanged
 
         ' Icon on Label770, marker Label908.
         If CheckBoxOneFootedRoulette.Checked Then
@@ -619,7 +619,7 @@ Partial Public Class BAL_Editor
 
     '*******************************
 
-    Private Sub CheckBoxSpecialStepOver_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CheckBoxSpecialStepOver_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxQuickScissors.CheckedChanged
 
         ' This handler reads and restyles CheckBoxQuickScissors, so that box's state alone decides
         ' the branch. Icon on Label767, marker Label904.
@@ -652,7 +652,7 @@ Partial Public Class BAL_Editor
 
     '*******************************
 
-    Private Sub CheckBoxChipBall_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CheckBoxChipBall_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxScooping.CheckedChanged
 
         ' This handler reads and restyles CheckBoxScooping, so that box's state alone decides the
         ' branch. Icon on Label766, marker Label906.
@@ -685,7 +685,7 @@ Partial Public Class BAL_Editor
 
     '*******************************
 
-    Private Sub CheckBox_S21_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox_S21_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox_S21.CheckedChanged
 
         ' Icon on Label828, marker Label902.
         If CheckBox_S21.Checked Then
@@ -717,7 +717,7 @@ Partial Public Class BAL_Editor
 
     '*******************************
 
-    Private Sub CheckBox83_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox83_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox83.CheckedChanged
 
         ' From here on the cards use image index 13 instead of 12; the pattern is otherwise
         ' unchanged. Icon on Label893, marker Label943.
@@ -750,7 +750,7 @@ Partial Public Class BAL_Editor
 
     '*******************************
 
-    Private Sub CheckBox85_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox85_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox85.CheckedChanged
 
         ' Icon on Label892, marker Label942.
         If CheckBox85.Checked Then
@@ -782,7 +782,7 @@ Partial Public Class BAL_Editor
 
     '*******************************
 
-    Private Sub CheckBox87_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox87_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox87.CheckedChanged
 
         ' Icon on Label891, marker Label941.
         If CheckBox87.Checked Then
@@ -814,7 +814,7 @@ Partial Public Class BAL_Editor
 
     '*******************************
 
-    Private Sub CheckBox89_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox89_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox89.CheckedChanged
 
         ' Icon on Label890, marker Label940.
         If CheckBox89.Checked Then
@@ -846,7 +846,7 @@ Partial Public Class BAL_Editor
 
     '*******************************
 
-    Private Sub CheckBox91_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox91_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox91.CheckedChanged
 
         ' Icon on Label889, marker Label939.
         If CheckBox91.Checked Then
@@ -878,7 +878,7 @@ Partial Public Class BAL_Editor
 
     '*******************************
 
-    Private Sub CheckBox93_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox93_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox93.CheckedChanged
 
         ' Icon on Label888, marker Label938.
         If CheckBox93.Checked Then
@@ -910,7 +910,7 @@ Partial Public Class BAL_Editor
 
     '*******************************
 
-    Private Sub CheckBox95_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox95_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox95.CheckedChanged
 
         ' Icon on Label887, marker Label937.
         If CheckBox95.Checked Then
@@ -942,7 +942,7 @@ Partial Public Class BAL_Editor
 
     '*******************************
 
-    Private Sub CheckBox94_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox94_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox94.CheckedChanged
 
         ' Icon on Label886, marker Label936.
         If CheckBox94.Checked Then
@@ -974,7 +974,7 @@ Partial Public Class BAL_Editor
 
     '*******************************
 
-    Private Sub CheckBox92_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox92_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox92.CheckedChanged
 
         ' Icon on Label885, marker Label928.
         If CheckBox92.Checked Then
@@ -1006,7 +1006,7 @@ Partial Public Class BAL_Editor
 
     '*******************************
 
-    Private Sub CheckBox90_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox90_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox90.CheckedChanged
 
         ' Icon on Label883, marker Label927.
         If CheckBox90.Checked Then
@@ -1038,7 +1038,7 @@ Partial Public Class BAL_Editor
 
     '*******************************
 
-    Private Sub CheckBox88_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox88_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox88.CheckedChanged
 
         ' Icon on Label849, marker Label926.
         If CheckBox88.Checked Then
@@ -1070,7 +1070,7 @@ Partial Public Class BAL_Editor
 
     '*******************************
 
-    Private Sub CheckBox86_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox86_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox86.CheckedChanged
 
         ' Icon on Label847, marker Label925.
         If CheckBox86.Checked Then
@@ -1102,7 +1102,7 @@ Partial Public Class BAL_Editor
 
     '*******************************
 
-    Private Sub CheckBox84_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox84_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox84.CheckedChanged
 
         ' Icon on Label845, marker Label924.
         If CheckBox84.Checked Then
@@ -1230,7 +1230,7 @@ Partial Public Class BAL_Editor
 
     '*******************************
 
-    Private Sub CheckBox81_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox81_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox81.CheckedChanged
 
         ' Icon on Label844, marker Label915.
         If CheckBox81.Checked Then
@@ -1262,7 +1262,7 @@ Partial Public Class BAL_Editor
 
     '*******************************
 
-    Private Sub CheckBox82_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox82_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox82.CheckedChanged
 
         ' Icon on Label832, marker Label914.
         If CheckBox82.Checked Then

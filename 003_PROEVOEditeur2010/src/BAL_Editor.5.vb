@@ -23,7 +23,7 @@ Partial Class BAL_Editor
     Public srcBAL() As Byte
     Public PathSaveBAL As String
 
-    Private Sub BAL_Editor_Load(sender As Object, e As EventArgs)
+    Private Sub BAL_Editor_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Text = "PEES | Become A Legend Editor " & BAL_Editor_Version
 
         ' These lists are read once when the form loads, before any save file is opened.
@@ -31,6 +31,11 @@ Partial Class BAL_Editor
         Editeur.LireIDPlayers()
         Editeur.LireCallnames()
         Editeur.LireBoots()
+        ' Save takes the row of the selected index, so each list follows its table's row order.
+        Dim noms = Function(table As DataTable) table.Rows.Cast(Of DataRow).Select(Function(r) r("Name")).ToArray()
+        ComboBoxCommentaire.Items.AddRange(noms(Editeur.TableCallnames))
+        ComboNation.Items.AddRange(noms(Editeur.TableNationalite))
+        ComboBoxBoots.Items.AddRange(noms(Editeur.TableBoots))
 
     End Sub
 

@@ -45,10 +45,11 @@ Partial Public Class BAL_Editor
         TextBox_Team.Text = LireINI("Teams", ID_BAL_Team, Application.StartupPath & "\IDTeams.ini")
         Dim ID_Logo As Integer
         ID_Logo = LireINI("LOGOS", ID_BAL_Team, Application.StartupPath & "\Logos.ini")
-        ' Image.FromFile throws FileNotFoundException when no PNG exists for this logo id, and it
-        ' keeps the file open while the image is in use.
-        PictureBoxLogo128.Image = Image.FromFile(Application.StartupPath & "\Ressources\Flags\128x128\" & ID_Logo & ".Png")
-        PictureBoxLogo64.Image = Image.FromFile(Application.StartupPath & "\Ressources\Flags\64x64\" & ID_Logo & ".Png")
+        ' File.OpenRead throws FileNotFoundException when no PNG exists for this logo id, and the
+        ' file stays open while the image is in use. (Image.FromFile hands the path to GDI+ as it
+        ' is, which finds no file by a path with backslashes under Mono.)
+        PictureBoxLogo128.Image = Image.FromStream(IO.File.OpenRead(Application.StartupPath & "\Ressources\Flags\128x128\" & ID_Logo & ".Png"))
+        PictureBoxLogo64.Image = Image.FromStream(IO.File.OpenRead(Application.StartupPath & "\Ressources\Flags\64x64\" & ID_Logo & ".Png"))
         TextBoxID.Text = plBALNow.PlayedID2
         TextNom.Text = plBALNow.PlayerName12
         TextNomDos.Text = plBALNow.ShirtName2

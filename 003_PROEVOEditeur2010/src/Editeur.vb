@@ -177,4 +177,8 @@ Public Class Editeur
     Public Sub BeforeDecompress(ByVal path As String)
     End Sub
 
+    Private Sub BALEditorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BALEditorToolStripMenuItem.Click
+        BAL_Editor.Show()
+    End Sub
+
 End Class

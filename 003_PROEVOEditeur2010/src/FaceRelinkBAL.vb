@@ -1,0 +1,3 @@
+Public Class FaceRelinkBAL
+
+End Class
