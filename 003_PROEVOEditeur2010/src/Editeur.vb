@@ -177,6 +177,10 @@ Public Class Editeur
     Public Sub BeforeDecompress(ByVal path As String)
     End Sub
 
+    Private Sub FIFAtoPESToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles FIFAtoPESToolStripMenuItem.Click, FMtoPESToolStripMenuItem.Click
+        If sender Is FIFAtoPESToolStripMenuItem Then FIFAtoPES.Show() Else FMtoPES.Show()
+    End Sub
+
     Private Sub BALEditorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BALEditorToolStripMenuItem.Click
         BAL_Editor.Show()
     End Sub
