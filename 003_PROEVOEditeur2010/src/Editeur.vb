@@ -190,4 +190,8 @@ Public Class Editeur
         If ListTeam.SelectedIndex >= 0 Then ChantsRelink.ShowDialog()
     End Sub
 
+    Private Sub BALEditorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BALEditorToolStripMenuItem.Click
+        BAL_Editor.Show()
+    End Sub
+
 End Class
