@@ -149,9 +149,9 @@ Partial Class Editeur
         '
         Me.ComboBox29.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox29.FormattingEnabled = True
-        Me.ComboBox29.Location = New System.Drawing.Point(110, 22)
+        Me.ComboBox29.Location = New System.Drawing.Point(130, 22)
         Me.ComboBox29.Name = "ComboBox29"
-        Me.ComboBox29.Size = New System.Drawing.Size(170, 21)
+        Me.ComboBox29.Size = New System.Drawing.Size(150, 21)
         Me.ComboBox29.TabIndex = 1
         '
         'RadioButtonDefaultChant
@@ -167,9 +167,9 @@ Partial Class Editeur
         '
         Me.ComboBoxPatternChants.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBoxPatternChants.FormattingEnabled = True
-        Me.ComboBoxPatternChants.Location = New System.Drawing.Point(110, 54)
+        Me.ComboBoxPatternChants.Location = New System.Drawing.Point(130, 54)
         Me.ComboBoxPatternChants.Name = "ComboBoxPatternChants"
-        Me.ComboBoxPatternChants.Size = New System.Drawing.Size(170, 21)
+        Me.ComboBoxPatternChants.Size = New System.Drawing.Size(150, 21)
         Me.ComboBoxPatternChants.TabIndex = 3
         '
         'Label2
