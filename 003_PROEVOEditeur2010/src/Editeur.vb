@@ -194,4 +194,12 @@ Public Class Editeur
         BAL_Editor.Show()
     End Sub
 
+    Private Sub ZlibEditorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ZlibEditorToolStripMenuItem.Click
+        ZlibEditor.Show()
+    End Sub
+
+    Private Sub IMGExplorerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IMGExplorerToolStripMenuItem.Click
+        IMG_Explorer.Show()
+    End Sub
+
 End Class

@@ -11,7 +11,7 @@ Imports System.ComponentModel
 Partial Public Class IMG_Explorer
     Inherits System.Windows.Forms.Form
 
-    Private Sub IMG_Explorer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub IMG_Explorer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Text = "PEES | IMG Explorer " + IMG_Explorer_Version
     End Sub
 

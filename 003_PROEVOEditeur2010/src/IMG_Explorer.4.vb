@@ -132,7 +132,7 @@ Partial Public Class IMG_Explorer
             Case "AIX Audio File"
                 Dim FileLast = System.Windows.Forms.Application.StartupPath & "\tmp\tmp2\music_tmp.aix"
                 My.Computer.FileSystem.WriteAllBytes(FileLast, SubFile_Niveau_0, False)
-                SubADX = BitConverter.ToUInt16(FileTmp, 64)
+                SubADX = BitConverter.ToUInt16(SubFile_Niveau_0, 64)
                 PlayerMusic.Show()
                 PlayerMusic.OpenAndRead_Music(FileLast)
                 ListViewIMG.Items(sel_bin).Selected = True
