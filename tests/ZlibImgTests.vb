@@ -86,6 +86,8 @@ Public Class ZlibImgTests
                                    all.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
                                    all.OfType(Of Button).First(Function(b) b.Text.Contains("Open") OrElse b.Text.Contains("Save")).PerformClick()
                                End Sub
+        ' Mono's file dialog breaks its recently-used list past ten entries (see BALEditorTests).
+        IO.File.Delete(IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), ".recently-used"))
         timer.Start()
     End Sub
 
