@@ -8,7 +8,12 @@ Namespace PESLib.Misc
 
         ''' <summary>Compresses data and returns it wrapped in a WESYS header.</summary>
         Public Function Compress(ByVal data As Byte()) As Byte()
-            Dim packed As Byte() = Ionic.Zlib.ZlibStream.CompressBuffer(data)
+            ' The default level gives the 78 9C stream header the game files and the program use.
+            Dim stream As New IO.MemoryStream
+            Using zlib As New Ionic.Zlib.ZlibStream(stream, Ionic.Zlib.CompressionMode.Compress, Ionic.Zlib.CompressionLevel.Default)
+                zlib.Write(data, 0, data.Length)
+            End Using
+            Dim packed As Byte() = stream.ToArray()
             Dim result(16 + packed.Length - 1) As Byte
             result(2) = 1
             System.Text.Encoding.ASCII.GetBytes("WESYS").CopyTo(result, 3)

@@ -80,7 +80,7 @@ Public Class EditeurTests
         Assert.Equal(data, New Zlib().DeCompress(packed))
         Dim bare(packed.Length - 17) As Byte
         Array.Copy(packed, 16, bare, 0, bare.Length)
-        Assert.Equal(&H78, bare(0))
+        Assert.Equal(New Byte() {&H78, &H9C}, bare.Take(2))
         Dim unz As Byte() = Nothing
         mZlib.Uncompress(bare, unz)
         Assert.Equal(data, unz)

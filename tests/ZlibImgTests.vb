@@ -9,8 +9,8 @@ Public Class ZlibImgTests
     Private Shared ReadOnly Dir As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "zlibimg" & Now.Ticks)).FullName
     Private Shared ReadOnly Plain As Byte() = Encoding.ASCII.GetBytes(New String("a"c, 300) & "end")
     Private Shared ReadOnly Packed As Byte() = New Zlib().Compress(Plain)
-    ''' <summary>The zlib stream of Packed, its header flagged 78 9C as the program looks for.</summary>
-    Private Shared ReadOnly Bare As Byte() = New Byte() {&H78, &H9C}.Concat(Packed.Skip(18)).ToArray()
+    ''' <summary>The bare zlib stream of Packed (78 9C ...).</summary>
+    Private Shared ReadOnly Bare As Byte() = Packed.Skip(16).ToArray()
     Private Shared ReadOnly Str As Byte() = Encoding.UTF8.GetBytes("STR" & ChrW(0) & "Bonjour" & ChrW(0) & "Hola" & ChrW(0))
     Private Shared ReadOnly Inner As Byte() = Multi(Payload(Encoding.ASCII.GetBytes("abc"), Encoding.ASCII.GetBytes("defgh")))
 
