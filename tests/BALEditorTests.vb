@@ -51,15 +51,19 @@ Public Class BALEditorTests
     End Function
 
     ''' <summary>
-    ''' Runs a handler of the form while a timer answers the dialogs it opens: a file dialog gets
-    ''' path and its Open/Save button, a message box is closed.
+    ''' Runs a handler of the form (sender: the form, or the control given) while a timer answers
+    ''' the dialogs it opens: a file dialog gets path and its Open/Save button, another dialog its OK
+    ''' button (a colour dialog) or else is closed (a message box).
     ''' </summary>
-    Private Shared Sub Run(ByVal form As BAL_Editor, ByVal handler As String, Optional ByVal path As String = "")
+    Friend Shared Sub Run(ByVal form As Form, ByVal handler As String, Optional ByVal path As String = "", Optional ByVal sender As Object = Nothing)
         Dim timer As New Timer With {.Interval = 100}
         AddHandler timer.Tick, Sub()
                                    For Each dialog As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.GetType().Namespace = "System.Windows.Forms").ToArray()
                                        Dim nom As ComboBox = dialog.Controls.OfType(Of ComboBox).FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
-                                       If nom Is Nothing Then
+                                       Dim ok As Button = dialog.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.Text = "OK")
+                                       If nom Is Nothing AndAlso ok IsNot Nothing Then
+                                           ok.PerformClick()
+                                       ElseIf nom Is Nothing Then
                                            dialog.Close()
                                        Else
                                            nom.Text = path
@@ -71,7 +75,7 @@ Public Class BALEditorTests
         ' left broken and the next dialog fails.
         IO.File.Delete(IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), ".recently-used"))
         timer.Start()
-        GetType(BAL_Editor).GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form, {form, EventArgs.Empty})
+        form.GetType().GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form, {If(sender, form), EventArgs.Empty})
         timer.Dispose()
     End Sub
 

@@ -194,4 +194,8 @@ Public Class Editeur
         BAL_Editor.Show()
     End Sub
 
+    Private Sub MLEditorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MLEditorToolStripMenuItem.Click
+        ML_Editor.Show()
+    End Sub
+
 End Class

@@ -53,14 +53,14 @@ Partial Public Class ML_Editor
     ''' were last copied into its controls.
     ''' </summary>
     Public tLM As ML
-    Public kits09LM As Kits09LM
+    Public kits09LM As PES2009Lib.Kits09
     ''' <summary>
     ''' kitsLM and teamLM are arrays separate from the typed kits09LM and t09LM fields. Nothing in
     ''' these declarations ties each pair together, so an edit to one shows up in the other only
     ''' where code copies it across.
     ''' </summary>
     Public kitsLM As Byte()
-    Public t09LM As Team09LM
+    Public t09LM As PES2009Lib.Team09OF2
     Public teamLM As Byte()
 
 End Class

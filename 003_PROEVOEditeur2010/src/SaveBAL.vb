@@ -18,7 +18,7 @@ Public Class SaveBAL
         End Set
     End Property
 
-    Private Property Mot(ByVal offset As Integer) As Integer
+    Protected Property Mot(ByVal offset As Integer) As Integer
         Get
             Return BitConverter.ToUInt16(DataBAL, offset)
         End Get
