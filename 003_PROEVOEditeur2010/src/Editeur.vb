@@ -202,4 +202,8 @@ Public Class Editeur
         IMG_Explorer.Show()
     End Sub
 
+    Private Sub MLEditorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MLEditorToolStripMenuItem.Click
+        ML_Editor.Show()
+    End Sub
+
 End Class
