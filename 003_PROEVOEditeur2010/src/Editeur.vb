@@ -177,4 +177,9 @@ Public Class Editeur
     Public Sub BeforeDecompress(ByVal path As String)
     End Sub
 
+    Private Sub OptionsToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles OptionsToolStripMenuItem.Click
+        Options.ShowDialog()
+        Options.Dispose()
+    End Sub
+
 End Class

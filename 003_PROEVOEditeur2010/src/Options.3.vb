@@ -36,7 +36,7 @@ Partial Public Class Options
             If o = 5260168.0 Then
             Else
                 MessageBox.Show("WRONG FILE" + ControlChars.Lf + "The file is corrupted or open [PC] PES2010_EDIT.bin")
-                MsgBox("The file should have : " + o + " octets")
+                MsgBox("The file should have : " + "5260168" + " octets")
                 Exit Sub
             End If
             TextBoxPathOF1.Text = OFPES2010.FileName
@@ -183,7 +183,7 @@ Partial Public Class Options
     End Sub
 
     Private Sub BtnAddProfiles_Click(sender As System.Object, e As System.EventArgs) Handles BtnAddProfiles.Click
-        If My.Settings.CountProfiles <= 6 Then
+        If My.Settings.CountProfiles < 6 Then
             NewProfile.ShowDialog()
         Else
             ' The message states a limit of 6, and the check compares against CountProfiles before
