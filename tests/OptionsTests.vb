@@ -34,6 +34,7 @@ Public MustInherit Class OptionsSetup
         For Each kv As KeyValuePair(Of String, Object) In avant
             PROEVOEditeur2010.My.Settings(kv.Key) = kv.Value
         Next
+        PROEVOEditeur2010.My.Forms.Editeur = Nothing
         If ailleurs Then
             IO.Directory.Delete(Application.StartupPath & "/Language", True)
             If IO.Directory.Exists(Application.StartupPath & "/Backup") Then IO.Directory.Delete(Application.StartupPath & "/Backup", True)
