@@ -176,12 +176,14 @@ Public Class RelinkTests
         IO.File.WriteAllText(source & "/a.adx", "a")
         IO.File.WriteAllText(source & "/b.adx", "b")
         Dim kitserver As String = IO.Directory.CreateDirectory(source & ".ks").FullName
+        Dim before As String = PROEVOEditeur2010.My.Settings.PathKitserver
         PROEVOEditeur2010.My.Settings.PathKitserver = kitserver
         Dim form As ChantsRelink = OpenChants()
         GetType(ChantsRelink).GetField("path", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(form, source)
         form.TextBox1.Text = "chant"
         form.TextBox3.Text = "5"
         Run(form, "Button2_Click")
+        PROEVOEditeur2010.My.Settings.PathKitserver = before
         Dim copied As String() = IO.Directory.GetFiles(kitserver & "/img/cs0d.img").Select(Function(f) IO.Path.GetFileName(f) & "=" & IO.File.ReadAllText(f)).OrderBy(Function(s) s).ToArray()
         Assert.Equal(2, copied.Length)
         Assert.Equal({"chant_5.adx", "chant_6.adx"}, copied.Select(Function(s) s.Split("="c)(0)))

@@ -206,4 +206,9 @@ Public Class Editeur
         ML_Editor.Show()
     End Sub
 
+    Private Sub OptionsToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles OptionsToolStripMenuItem.Click
+        Options.ShowDialog()
+        Options.Dispose()
+    End Sub
+
 End Class
