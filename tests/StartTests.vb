@@ -13,4 +13,14 @@ Public Class StartTests
         form.Close()
     End Sub
 
+    <Fact>
+    Public Sub SettingsNobodyReadKeepTheirDefaultsThroughASave()
+        ' A new instance, as at a start that reads the team file's settings and not these.
+        Dim settings As New PROEVOEditeur2010.My.MySettings
+        Assert.NotNull(settings.PathUn11_TeamNames)
+        settings.Save()
+        settings.Reload()
+        Assert.Equal({"English", ";"}, {settings.Language_OF, settings.csvSeparator})
+    End Sub
+
 End Class

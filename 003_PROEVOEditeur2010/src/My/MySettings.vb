@@ -3,12 +3,13 @@ Namespace My
     Partial Friend NotInheritable Class MySettings
 
         ''' <summary>
-        ''' The profiles (StringCollections) are changed in place. Mono's settings provider writes such
-        ''' a setting again only when it is assigned, where .NET Framework does it once it is read.
+        ''' Every value is assigned again before it is written. Mono's settings provider writes a value
+        ''' that was never read (a default) as empty, and a StringCollection changed in place (the
+        ''' profiles) not at all, unless it is assigned; .NET Framework writes both as they stand.
         ''' </summary>
         Private Sub MySettings_SettingsSaving(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.SettingsSaving
             For Each value As System.Configuration.SettingsPropertyValue In PropertyValues
-                If TypeOf value.PropertyValue Is System.Collections.Specialized.StringCollection Then value.PropertyValue = value.PropertyValue
+                value.PropertyValue = value.PropertyValue
             Next
         End Sub
 
