@@ -119,6 +119,31 @@ Public Class BALEditorTests
     End Sub
 
     <Fact>
+    Public Sub AnotherSaveReplacesTheOpenOneAndARejectedFileDoesNot()
+        ' The first save's Teamwork (byte 139) is above the second's.
+        Dim first As String = MakeSave("Zidan")
+        Dim save As Byte() = IO.File.ReadAllBytes(first)
+        save(BAL_Editor.Offset_Player_Datas_Start + 139) = 80
+        save(BAL_Editor.Offset_Player_Datas_Now + 139) = 85
+        IO.File.WriteAllBytes(first, save)
+        Dim form As BAL_Editor = Opened(first)
+        Assert.Equal(80D, form.NumericUpDown92.Minimum)
+        Dim second As String = MakeSave("Henri")
+        Run(form, "OpenToolStripMenuItem_Click", second)
+        Assert.Equal(70D, form.NumericUpDown92.Value)
+        ' A file of another size, from the menu or the toolbar, leaves the second save to Save.
+        Dim rejected As String = IO.Path.GetTempFileName()
+        IO.File.WriteAllBytes(rejected, New Byte(999) {})
+        Run(form, "OpenToolStripMenuItem_Click", rejected)
+        Run(form, "ToolStripBtnOpen_Click", rejected)
+        Run(form, "SaveToolStripMenuItem_Click")
+        form.Close()
+        Assert.Equal(4513920, IO.File.ReadAllBytes(second).Length)
+        Assert.Equal("Henri", New PlayerBAL_Now With {.playerDataBAL = IO.File.ReadAllBytes(second).Skip(BAL_Editor.Offset_Player_Datas_Now).Take(220).ToArray()}.PlayerName12)
+        Assert.Equal(1000, IO.File.ReadAllBytes(rejected).Length)
+    End Sub
+
+    <Fact>
     Public Sub EditsRecomputeTheXpAndCountTheCards()
         Dim form As BAL_Editor = Opened(MakeSave("Zidan"))
         ' XP = (trained - base) * 100 + the stored XP; the trained rating can't go below the base.

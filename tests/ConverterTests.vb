@@ -145,6 +145,17 @@ Public Class ConverterTests
         f.Close()
     End Sub
 
+    <Theory, InlineData(GetType(FIFAtoPES)), InlineData(GetType(FMtoPES))>
+    Public Sub ASweeperIsRegisteredSWP(type As Type)
+        Dim f As Form = Ouvrir(type)
+        ' Zidane at 20 as a sweeper (column 63) too: SW comes before MC.
+        f.GetType().GetProperty("DataSet1", Membres).GetValue(f).Tables(0).Rows(0)(63) = 20
+        C(f, "ComboBox1").SelectedIndex = 1
+        C(f, "ListView1").Items(2).Selected = True
+        Assert.Equal("SWP", C(f, "ComboPosEnreg").SelectedItem)
+        f.Close()
+    End Sub
+
     <Fact>
     Public Sub Button902LoadsTheFM902DatabaseThroughTheSameRoutine()
         Dim dossier As String = IO.Path.Combine(Application.StartupPath, "FM09")

@@ -82,6 +82,16 @@ Public Class MLEditorTests
     End Sub
 
     <Fact>
+    Public Sub AFileOfAnotherSizeIsRefused()
+        Dim path As String = IO.Path.GetTempFileName()
+        IO.File.WriteAllBytes(path, New Byte(99) {})
+        Dim form As ML_Editor = Opened(path)
+        Assert.Null(form.srcML)
+        Assert.Null(form.PathSaveML)
+        form.Close()
+    End Sub
+
+    <Fact>
     Public Sub MenuOpensTheEditorThatSavesNothingBeforeAnOpen()
         BALEditorTests.Run(PROEVOEditeur2010.My.Forms.Editeur, "MLEditorToolStripMenuItem_Click")
         Dim form As ML_Editor = PROEVOEditeur2010.My.Forms.ML_Editor

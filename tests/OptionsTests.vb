@@ -67,7 +67,8 @@ Public Class OptionsTests
         Dim f As Options = PROEVOEditeur2010.My.Forms.Options
         f.Show()
         Clic(f, "ButtonClearAll_Click")
-        For Each name As String In {"Main", "Other"}
+        ' An empty name makes no profile.
+        For Each name As String In {"Main", "", "Other"}
             Dim np As New NewProfile
             np.TextBoxName.Text = name
             Clic(np, "OK_Button_Click")

@@ -92,11 +92,13 @@ Public Class RelinkTests
     <Fact>
     Public Sub BannersAreAutoAttributedAndDensitiesSetOnARange()
         Dim form As BannerRelink = OpenBanners()
-        form.NumericUpDown1.Value = 30
+        form.NumericUpDown1.Value = 39
         Run(form, "Button1_Click")
-        ' Rows 0 to nbFile2306 - 40 get slot 30 + row, less Offset_Banner (1).
-        Assert.Equal({29, 30, 49, 0}, {0, 1, 20, 21}.Select(Function(i) CInt(ed.DtTeam.Rows(i)("SlotFlag"))))
-        Assert.Equal("20|0||Slot 49|No Banners", Cells(form, 20))
+        ' Rows 0 to nbFile2306 - 40 get the slots from 39 on, the last row the last slot; SlotFlag
+        ' is the slot less Offset_Banner (1), plus 1.
+        Assert.Equal({39, 40, 59, 0}, {0, 1, 20, 21}.Select(Function(i) CInt(ed.DtTeam.Rows(i)("SlotFlag"))))
+        Assert.Equal("0|0||Slot 39|No Banners", Cells(form, 0))
+        Assert.Equal("20|0||Slot 59|No Banners", Cells(form, 20))
         form.RadioButton10.Checked = True
         form.NumericUpDown2.Value = 4
         form.NumericUpDown3.Value = 6

@@ -512,14 +512,15 @@ Partial Public Class BAL_Editor
     End Sub
 
     ''' <summary>
-    ''' Teamwork has no paired field. It shares the rating bands of the other attributes and also
-    ''' recolours Label553.
+    ''' Same floor pairing as NUDEqui, with NumericUpDown92. It shares the rating bands of the other
+    ''' attributes and also recolours Label553.
     ''' </summary>
     Private Sub NUDJeuEquipe_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NUDJeuEquipe.ValueChanged
         Dim var As Integer = Convert.ToInt32(NUDJeuEquipe.Value)
-        If (NUDJeuEquipe.Value <= var) Then
-            NUDJeuEquipe.Value = var
+        If (NumericUpDown92.Value <= var) Then
+            NumericUpDown92.Value = var
         End If
+        NumericUpDown92.Minimum = var
         If (var < 100 And var > 94) Then
             NUDJeuEquipe.BackColor = Color.Red
             ' Label553 always gets the same band colour as NUDJeuEquipe; each branch sets both, so

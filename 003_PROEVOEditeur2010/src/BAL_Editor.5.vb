@@ -51,14 +51,11 @@ Partial Class BAL_Editor
             Exit Sub
         End If
 
-        ' The whole file is read into memory, and any read error propagates uncaught from this
-        ' handler.
-        srcBAL = File.ReadAllBytes(OpenFileDialog1.FileName)
         ' The length is held as a String, so the comparison below converts it back to a number.
-        Dim l As String = srcBAL.Length
+        Dim l As String = New FileInfo(OpenFileDialog1.FileName).Length
 
-        ' Only a file of exactly 4513920 bytes is accepted. srcBAL already holds the rejected
-        ' bytes at this point, while PathSaveBAL and the status label keep the previous path.
+        ' Only a file of exactly 4513920 bytes is accepted; srcBAL, PathSaveBAL and the status
+        ' label keep the previous save until ChargerBAL reads the file.
         If l <> 4513920 Then
             MessageBox.Show("WRONG FILE" & vbLf & "The file is corrupted or open [PC] PES2010_BLxx.bin")
             MsgBox("The file should have : " & "4513920" & " octets")

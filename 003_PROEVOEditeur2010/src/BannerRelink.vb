@@ -114,7 +114,7 @@ Public Class BannerRelink
         ' Rows 0 to nbFile2306 - 40 get consecutive slots starting at NumericUpDown1. With 100
         ' slots, rows 0 to 60 change and higher rows keep their value.
         For j As Integer = 0 To Editeur.nbFile2306 - 1 - 39
-            Editeur.DtTeam.Rows(j)("SlotFlag") = (NumericUpDown1.Value + j) - Editeur.DtTeam.Rows(j)("Offset_Banner")
+            Editeur.DtTeam.Rows(j)("SlotFlag") = (NumericUpDown1.Value + j) - Editeur.DtTeam.Rows(j)("Offset_Banner") + 1
         Next
 
         AfficherAllListBanners()

@@ -164,7 +164,7 @@ Partial Public Class FIFAtoPES
         If CInt(TextBoxGK.Text) = 20 Then
             ComboPosEnreg.SelectedItem = "GK"
         ElseIf CInt(TextBoxSW.Text) = 20 Then
-            ComboPosEnreg.SelectedItem = "CWP"
+            ComboPosEnreg.SelectedItem = "SWP"
         ElseIf CInt(TextBoxDL.Text) = 20 Then
             ComboPosEnreg.SelectedItem = "SB"
         ElseIf CInt(TextBoxDC.Text) = 20 Then

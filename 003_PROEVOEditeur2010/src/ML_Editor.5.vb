@@ -59,6 +59,12 @@ Partial Public Class ML_Editor
         OpenFileDialog1.Title = "Open a Master League Save File"
         OpenFileDialog1.Filter = "Master League save (*.bin)|*.bin|Tous les fichiers (*.*)|*.*"
         If OpenFileDialog1.ShowDialog = DialogResult.Cancel Then Exit Sub
+        ' Only a file of exactly 840 bytes is accepted, as the BAL editor accepts its saves.
+        If New IO.FileInfo(OpenFileDialog1.FileName).Length <> 840 Then
+            MessageBox.Show("WRONG FILE" & vbLf & "The file is corrupted or not a Master League save")
+            MsgBox("The file should have : " & 840 & " octets")
+            Exit Sub
+        End If
 
         srcML = IO.File.ReadAllBytes(OpenFileDialog1.FileName)
         PathSaveML = OpenFileDialog1.FileName
