@@ -60,6 +60,13 @@ Public Class ListingTests
 
     <Fact>
     Public Sub PlayersListingButtonsWriteTheirLists()
+        ' The players file chosen with the Unnamed_4 button, the team file with Unnamed_11's.
+        Dim files As String() = {Settings.PathUn04_Players, Settings.PathUn11_TeamNames}
+        Dim o As Options = AvecProfil()
+        Assert.True(o.BtnLoadUn4.Enabled)
+        BALEditorTests.Run(o, "BtnLoadFile_Click", files(0), o.BtnLoadUn4)
+        BALEditorTests.Run(o, "BtnLoadFile_Click", files(1), o.BtnLoadUn11)
+        o.Dispose()
         Dim tous As String() = Liste("ButtonListPlayersID")
         Assert.Equal(11, tous.Length)
         Assert.Equal({"ID,Name,Team", "101,Alpha,", "102,Beta,Olympique"}, tous.Take(3))

@@ -50,6 +50,17 @@ Public MustInherit Class OptionsSetup
         form.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(form, args)
     End Sub
 
+    ''' <summary>The Options form (default instance) shown with one profile, "Main", selected.</summary>
+    Friend Shared Function AvecProfil() As Options
+        Dim f As Options = PROEVOEditeur2010.My.Forms.Options
+        f.Show()
+        Clic(f, "ButtonClearAll_Click")
+        Dim np As New NewProfile
+        np.TextBoxName.Text = "Main"
+        Clic(np, "OK_Button_Click")
+        Return f
+    End Function
+
     Friend Shared Function Settings() As PROEVOEditeur2010.My.MySettings
         Return PROEVOEditeur2010.My.Settings
     End Function
@@ -119,6 +130,31 @@ Public Class OptionsTests
         Assert.Equal("", Options.Profil(1)(0))
         Assert.Equal("False", Options.Profil(1)(14))
         f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub BannersFileChosenGivesItsSlotsToBannersRelink()
+        ' unnamed_2306.bin: a packed file whose content counts 60 subfiles.
+        Dim banners As String = IO.Path.GetTempFileName()
+        IO.File.WriteAllBytes(banners, New PESLib.Misc.Zlib().Compress(BitConverter.GetBytes(60)))
+        Dim f As Options = AvecProfil()
+        BALEditorTests.Run(f, "BtnLoadFile_Click", banners, f.BtnLoadBanners)
+        Assert.Equal(banners, Settings.Path_Banners_2306_dt07)
+        Assert.Equal("", Options.Profil(0)(4))
+        f.Dispose()
+
+        ' Editeur takes it at its next start.
+        PROEVOEditeur2010.My.Forms.Editeur = Nothing
+        Dim ed As Editeur = PROEVOEditeur2010.My.Forms.Editeur
+        ed.Show()
+        ed.LireTeams(EditeurTests.MakeTeamFile())
+        BALEditorTests.Run(ed, "BannersRelinkToolStripMenuItem_Click")
+        Dim relink As BannerRelink = PROEVOEditeur2010.My.Forms.BannerRelink
+        Assert.Equal("There are 60 banners slots in unnamed_2306.bin", relink.Label1.Text)
+        relink.NumericUpDown1.Value = 39
+        Clic(relink, "Button1_Click")
+        Assert.Equal(59, ed.DtTeam.Rows(20)("SlotFlag"))
+        relink.Close()
     End Sub
 
     <Fact>

@@ -173,6 +173,30 @@ Public Class RelinkTests
     End Sub
 
     <Fact>
+    Public Sub ChantSlotGivenWithOKIsWrittenToTheTeamFile()
+        Loaded()
+        ed.ListTeam.SelectedIndex = 6
+        Assert.True(ed.RadioButtonDefaultChant.Checked)
+        ' In the dialog, slot 30 is used, then OK.
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   Dim form As ChantsRelink = Application.OpenForms.OfType(Of ChantsRelink).FirstOrDefault()
+                                   If form Is Nothing Then Exit Sub
+                                   timer.Stop()
+                                   form.ListViewChants.Items(30).Selected = True
+                                   Run(form, "ButtonUseSlot_Click")
+                                   Run(form, "OK_Button_Click")
+                               End Sub
+        timer.Start()
+        Run(ed, "ChantsRelinkToolStripMenuItem_Click")
+        timer.Dispose()
+        Assert.False(ed.RadioButtonDefaultChant.Checked)
+        ed.LireTeams(ed.PathFile65)
+        Assert.Equal({30, 12}, {ed.DtTeam.Rows(6)("Chants"), ed.DtTeam.Rows(5)("Chants")})
+        Assert.Equal("Olympique", ed.DtTeam.Rows(5)("TeamName1"))
+    End Sub
+
+    <Fact>
     Public Sub ChantFilesAreCopiedUnderTheKitserver()
         Dim source As String = IO.Directory.CreateDirectory(IO.Path.GetTempFileName() & ".d").FullName
         IO.File.WriteAllText(source & "/a.adx", "a")

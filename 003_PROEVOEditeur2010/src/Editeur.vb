@@ -186,8 +186,17 @@ Public Class Editeur
         If ListTeam.Items.Count > 0 Then BannerRelink.Show()
     End Sub
 
+    ''' <summary>
+    ''' On OK, each team's chant byte goes back into the team file, written over PathFile65 as Banners
+    ''' Relink saves the banners, and the selected team shows its chant again.
+    ''' </summary>
     Private Sub ChantsRelinkToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChantsRelinkToolStripMenuItem.Click
-        If ListTeam.SelectedIndex >= 0 Then ChantsRelink.ShowDialog()
+        If ListTeam.SelectedIndex < 0 OrElse ChantsRelink.ShowDialog() <> DialogResult.OK Then Exit Sub
+        For i As Integer = 0 To 340
+            Un11_Unz(Offset_DB_11_Chants + i) = DtTeam.Rows(i)("Chants")
+        Next
+        IO.File.WriteAllBytes(PathFile65, New Zlib().Compress(Un11_Unz))
+        ListTeam_SelectedIndexChanged(sender, e)
     End Sub
 
     Private Sub BALEditorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BALEditorToolStripMenuItem.Click

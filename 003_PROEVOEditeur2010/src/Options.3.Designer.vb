@@ -55,6 +55,8 @@ Partial Class Options
     Friend WithEvents ButnLoadUn12 As System.Windows.Forms.Button
     Friend WithEvents PictureBoxU12 As System.Windows.Forms.PictureBox
     Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents LabelBanners As System.Windows.Forms.Label
+    Friend WithEvents BtnLoadBanners As System.Windows.Forms.Button
     Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
     Friend WithEvents RadioButtonUTF8Export As System.Windows.Forms.RadioButton
     Friend WithEvents RadioButtonUnicodeExport As System.Windows.Forms.RadioButton

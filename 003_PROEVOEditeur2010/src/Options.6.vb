@@ -2,14 +2,16 @@ Partial Public Class Options
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' The setting and the profile slot that each database or map file button fills.
+    ''' The setting and the profile slot that each database or map file button fills; the banners
+    ''' file has no profile slot.
     ''' </summary>
     Private Shared ReadOnly CheminsFichiers As New Dictionary(Of String, Object()) From {
         {"BtnLoadUn4", {"PathUn04_Players", 4}}, {"BtnLoadUn6", {"PathUn06_NBPlayers", 23}},
         {"BtnLoadUn10", {"PathUn10_Formations", 5}}, {"BtnLoadUn11", {"PathUn11_TeamNames", 6}},
         {"ButnLoadUn12", {"PathUn12_Leagues", 26}}, {"BtnLoadFacesMap", {"PathMapFaces", 7}},
         {"BtnLoadBootsMap", {"PathMapBoots", 8}}, {"BtnLoadBallsMap", {"PathMapBalls", 9}},
-        {"BtnLoadStadiumsMap", {"PathMapStadiums", 10}}, {"BtnLoadUniMap", {"PathMapUni", 11}}}
+        {"BtnLoadStadiumsMap", {"PathMapStadiums", 10}}, {"BtnLoadUniMap", {"PathMapUni", 11}},
+        {"BtnLoadBanners", {"Path_Banners_2306_dt07"}}}
 
     ' The profile slots of the files that the backup boxes choose, in the order of CasesBackup.
     Private Shared ReadOnly SlotsBackup As Integer() = {1, 4, 5, 6, 7, 8, 9, 10, 11}
@@ -167,9 +169,9 @@ Partial Public Class Options
 
     ''' <summary>
     ''' The database and kitserver map buttons: the chosen file goes in its setting and in its slot
-    ''' of the selected profile. A database file must be a packed file (WESYS at byte 3).
+    ''' of the selected profile. A database file (not a map) must be a packed file (WESYS at byte 3).
     ''' </summary>
-    Private Sub BtnLoadFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnLoadUn4.Click, BtnLoadUn6.Click, BtnLoadUn10.Click, BtnLoadUn11.Click, ButnLoadUn12.Click, BtnLoadFacesMap.Click, BtnLoadBootsMap.Click, BtnLoadBallsMap.Click, BtnLoadStadiumsMap.Click, BtnLoadUniMap.Click
+    Private Sub BtnLoadFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnLoadUn4.Click, BtnLoadUn6.Click, BtnLoadUn10.Click, BtnLoadUn11.Click, ButnLoadUn12.Click, BtnLoadFacesMap.Click, BtnLoadBootsMap.Click, BtnLoadBallsMap.Click, BtnLoadStadiumsMap.Click, BtnLoadUniMap.Click, BtnLoadBanners.Click
         If (Me.ComboBoxProfiles.SelectedItem = "") Then
             MsgBox("Create a profile before !")
         Else
@@ -182,7 +184,7 @@ Partial Public Class Options
     End Sub
 
     Private Sub ChoisirFichier(ByVal bouton As String, ByVal path As String)
-        If CheminsFichiers(bouton)(0).StartsWith("PathUn") Then
+        If Not CheminsFichiers(bouton)(0).StartsWith("PathMap") Then
             src = System.IO.File.ReadAllBytes(path)
             If src.Length < 8 OrElse System.Text.Encoding.ASCII.GetString(src, 3, 5) <> "WESYS" Then
                 MessageBox.Show("WRONG FILE" + ControlChars.Lf + "The file is not a packed PES 2010 database file")
@@ -190,7 +192,7 @@ Partial Public Class Options
             End If
         End If
         My.Settings(CheminsFichiers(bouton)(0)) = path
-        Profil(ComboBoxProfiles.SelectedIndex)(CheminsFichiers(bouton)(1)) = path
+        If bouton = "BtnLoadBanners" Then path_Banners = path Else Profil(ComboBoxProfiles.SelectedIndex)(CheminsFichiers(bouton)(1)) = path
         Call TestFiles()
     End Sub
 #End Region

@@ -82,6 +82,8 @@ Partial Class Options
         Me.ButnLoadUn12 = New System.Windows.Forms.Button()
         Me.Label21 = New System.Windows.Forms.Label()
         Me.PictureBoxU12 = New System.Windows.Forms.PictureBox()
+        Me.LabelBanners = New System.Windows.Forms.Label()
+        Me.BtnLoadBanners = New System.Windows.Forms.Button()
         Me.CheckBoxAutoLoadAll = New System.Windows.Forms.CheckBox()
         Me.LabelProfile = New System.Windows.Forms.Label()
         Me.BtnSaveProfile = New System.Windows.Forms.Button()
@@ -394,7 +396,6 @@ Partial Class Options
         '
         'BtnLoadUn4
         '
-        Me.BtnLoadUn4.Enabled = False
         Me.BtnLoadUn4.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BtnLoadUn4.Location = New System.Drawing.Point(208, 45)
         Me.BtnLoadUn4.Name = "BtnLoadUn4"
@@ -431,7 +432,7 @@ Partial Class Options
         Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
         Me.TableLayoutPanel1.Controls.Add(Me.OK_Button, 0, 0)
         Me.TableLayoutPanel1.Controls.Add(Me.Cancel_Button, 1, 0)
-        Me.TableLayoutPanel1.Location = New System.Drawing.Point(665, 596)
+        Me.TableLayoutPanel1.Location = New System.Drawing.Point(665, 627)
         Me.TableLayoutPanel1.Name = "TableLayoutPanel1"
         Me.TableLayoutPanel1.RowCount = 1
         Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
@@ -468,7 +469,7 @@ Partial Class Options
         Me.TabControl1.Multiline = True
         Me.TabControl1.Name = "TabControl1"
         Me.TabControl1.SelectedIndex = 0
-        Me.TabControl1.Size = New System.Drawing.Size(823, 553)
+        Me.TabControl1.Size = New System.Drawing.Size(823, 584)
         Me.TabControl1.TabIndex = 1
         '
         'TabPage2
@@ -564,7 +565,7 @@ Partial Class Options
         Me.GroupBox6.Controls.Add(Me.CheckBoxAutoLoadAll)
         Me.GroupBox6.Location = New System.Drawing.Point(9, 225)
         Me.GroupBox6.Name = "GroupBox6"
-        Me.GroupBox6.Size = New System.Drawing.Size(690, 295)
+        Me.GroupBox6.Size = New System.Drawing.Size(690, 326)
         Me.GroupBox6.TabIndex = 23
         Me.GroupBox6.TabStop = False
         Me.GroupBox6.Text = "Files existing ?"
@@ -912,9 +913,11 @@ Partial Class Options
         Me.GroupBox13.Controls.Add(Me.ButnLoadUn12)
         Me.GroupBox13.Controls.Add(Me.Label21)
         Me.GroupBox13.Controls.Add(Me.PictureBoxU12)
+        Me.GroupBox13.Controls.Add(Me.LabelBanners)
+        Me.GroupBox13.Controls.Add(Me.BtnLoadBanners)
         Me.GroupBox13.Location = New System.Drawing.Point(6, 19)
         Me.GroupBox13.Name = "GroupBox13"
-        Me.GroupBox13.Size = New System.Drawing.Size(261, 267)
+        Me.GroupBox13.Size = New System.Drawing.Size(261, 298)
         Me.GroupBox13.TabIndex = 12
         Me.GroupBox13.TabStop = False
         Me.GroupBox13.Text = "Database"
@@ -1082,6 +1085,25 @@ Partial Class Options
         Me.PictureBoxU12.TabIndex = 42
         Me.PictureBoxU12.TabStop = False
         Me.ToolTip1.SetToolTip(Me.PictureBoxU12, "Show if file exist !")
+        '
+        'LabelBanners
+        '
+        Me.LabelBanners.AutoSize = True
+        Me.LabelBanners.Location = New System.Drawing.Point(6, 268)
+        Me.LabelBanners.Name = "LabelBanners"
+        Me.LabelBanners.Size = New System.Drawing.Size(144, 13)
+        Me.LabelBanners.TabIndex = 65
+        Me.LabelBanners.Text = "unnamed_2306.bin (Banners)"
+        '
+        'BtnLoadBanners
+        '
+        Me.BtnLoadBanners.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BtnLoadBanners.Location = New System.Drawing.Point(208, 262)
+        Me.BtnLoadBanners.Name = "BtnLoadBanners"
+        Me.BtnLoadBanners.Size = New System.Drawing.Size(25, 25)
+        Me.BtnLoadBanners.TabIndex = 66
+        Me.BtnLoadBanners.Text = "..."
+        Me.BtnLoadBanners.UseVisualStyleBackColor = True
         '
         'CheckBoxAutoLoadAll
         '
@@ -1848,7 +1870,7 @@ Partial Class Options
         Me.TabPage1.Location = New System.Drawing.Point(4, 23)
         Me.TabPage1.Name = "TabPage1"
         Me.TabPage1.Padding = New System.Windows.Forms.Padding(3)
-        Me.TabPage1.Size = New System.Drawing.Size(815, 526)
+        Me.TabPage1.Size = New System.Drawing.Size(815, 557)
         Me.TabPage1.TabIndex = 4
         Me.TabPage1.Text = "Preferences"
         Me.TabPage1.UseVisualStyleBackColor = True
@@ -2359,7 +2381,7 @@ Partial Class Options
         'CheckBoxShowProfileManager
         '
         Me.CheckBoxShowProfileManager.AutoSize = True
-        Me.CheckBoxShowProfileManager.Location = New System.Drawing.Point(12, 603)
+        Me.CheckBoxShowProfileManager.Location = New System.Drawing.Point(12, 634)
         Me.CheckBoxShowProfileManager.Name = "CheckBoxShowProfileManager"
         Me.CheckBoxShowProfileManager.Size = New System.Drawing.Size(205, 17)
         Me.CheckBoxShowProfileManager.TabIndex = 21
@@ -2411,7 +2433,7 @@ Partial Class Options
         Me.Label16.AutoSize = True
         Me.Label16.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label16.ForeColor = System.Drawing.Color.Red
-        Me.Label16.Location = New System.Drawing.Point(272, 602)
+        Me.Label16.Location = New System.Drawing.Point(272, 633)
         Me.Label16.Name = "Label16"
         Me.Label16.Size = New System.Drawing.Size(326, 16)
         Me.Label16.TabIndex = 22
@@ -2423,7 +2445,7 @@ Partial Class Options
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.CancelButton = Me.Cancel_Button
-        Me.ClientSize = New System.Drawing.Size(818, 635)
+        Me.ClientSize = New System.Drawing.Size(818, 666)
         Me.Controls.Add(Me.Label16)
         Me.Controls.Add(Me.Label6)
         Me.Controls.Add(Me.Panel1)
