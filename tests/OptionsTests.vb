@@ -75,11 +75,9 @@ Public Class OptionsTests
 
     <Fact>
     Public Sub ProfileIsCreatedSavedChosenAndDeleted()
-        Dim f As Options = PROEVOEditeur2010.My.Forms.Options
-        f.Show()
-        Clic(f, "ButtonClearAll_Click")
+        Dim f As Options = AvecProfil()
         ' An empty name makes no profile.
-        For Each name As String In {"Main", "", "Other"}
+        For Each name As String In {"", "Other"}
             Dim np As New NewProfile
             np.TextBoxName.Text = name
             Clic(np, "OK_Button_Click")
