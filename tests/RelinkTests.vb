@@ -173,23 +173,24 @@ Public Class RelinkTests
     End Sub
 
     <Fact>
-    Public Sub ChantSlotGivenWithOKIsWrittenToTheTeamFile()
+    Public Sub ChantSlotGivenWithOKIsWrittenToTheTeamFileAndWithCancelIsNot()
         Loaded()
-        ed.ListTeam.SelectedIndex = 6
-        Assert.True(ed.RadioButtonDefaultChant.Checked)
-        ' In the dialog, slot 30 is used, then OK.
-        Dim timer As New Timer With {.Interval = 100}
-        AddHandler timer.Tick, Sub()
-                                   Dim form As ChantsRelink = Application.OpenForms.OfType(Of ChantsRelink).FirstOrDefault()
-                                   If form Is Nothing Then Exit Sub
-                                   timer.Stop()
-                                   form.ListViewChants.Items(30).Selected = True
-                                   Run(form, "ButtonUseSlot_Click")
-                                   Run(form, "OK_Button_Click")
-                               End Sub
-        timer.Start()
-        Run(ed, "ChantsRelinkToolStripMenuItem_Click")
-        timer.Dispose()
+        ' In the dialog, team 5 is given slot 40, then Cancel; team 6 (default chants) slot 30, then OK.
+        For Each choice As Object() In {New Object() {5, 40, "Cancel_Button_Click"}, New Object() {6, 30, "OK_Button_Click"}}
+            ed.ListTeam.SelectedIndex = choice(0)
+            Dim timer As New Timer With {.Interval = 100}
+            AddHandler timer.Tick, Sub()
+                                       Dim form As ChantsRelink = Application.OpenForms.OfType(Of ChantsRelink).FirstOrDefault()
+                                       If form Is Nothing Then Exit Sub
+                                       timer.Stop()
+                                       form.ListViewChants.Items(choice(1)).Selected = True
+                                       Run(form, "ButtonUseSlot_Click")
+                                       Run(form, choice(2))
+                                   End Sub
+            timer.Start()
+            Run(ed, "ChantsRelinkToolStripMenuItem_Click")
+            timer.Dispose()
+        Next
         Assert.False(ed.RadioButtonDefaultChant.Checked)
         ed.LireTeams(ed.PathFile65)
         Assert.Equal({30, 12}, {ed.DtTeam.Rows(6)("Chants"), ed.DtTeam.Rows(5)("Chants")})

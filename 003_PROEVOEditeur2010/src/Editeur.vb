@@ -188,14 +188,16 @@ Public Class Editeur
 
     ''' <summary>
     ''' On OK, each team's chant byte goes back into the team file, written over PathFile65 as Banners
-    ''' Relink saves the banners, and the selected team shows its chant again.
+    ''' Relink saves the banners; on Cancel, each team takes its chant byte back from the file. Then
+    ''' the selected team shows its chant again.
     ''' </summary>
     Private Sub ChantsRelinkToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChantsRelinkToolStripMenuItem.Click
-        If ListTeam.SelectedIndex < 0 OrElse ChantsRelink.ShowDialog() <> DialogResult.OK Then Exit Sub
+        If ListTeam.SelectedIndex < 0 Then Exit Sub
+        Dim ok As Boolean = ChantsRelink.ShowDialog() = DialogResult.OK
         For i As Integer = 0 To 340
-            Un11_Unz(Offset_DB_11_Chants + i) = DtTeam.Rows(i)("Chants")
+            If ok Then Un11_Unz(Offset_DB_11_Chants + i) = DtTeam.Rows(i)("Chants") Else DtTeam.Rows(i)("Chants") = Un11_Unz(Offset_DB_11_Chants + i)
         Next
-        IO.File.WriteAllBytes(PathFile65, New Zlib().Compress(Un11_Unz))
+        If ok Then IO.File.WriteAllBytes(PathFile65, New Zlib().Compress(Un11_Unz))
         ListTeam_SelectedIndexChanged(sender, e)
     End Sub
 
