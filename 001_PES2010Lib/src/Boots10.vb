@@ -19,7 +19,12 @@ Public Class Boots10
             Next
 
             'Add the string
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, BootsData, 0)
+            Dim nameBytes As Byte() = System.Text.Encoding.UTF8.GetBytes(value)
+            Dim count As Integer = Math.Min(nameBytes.Length, 64)
+            Do While count > 0 AndAlso count < nameBytes.Length AndAlso (nameBytes(count) And &HC0) = &H80
+                count -= 1
+            Loop
+            Array.Copy(nameBytes, 0, BootsData, 0, count)
         End Set
     End Property
 
