@@ -17,7 +17,12 @@ Public Class League10
             Next
 
             'Add the string
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, LeagueData, 76)
+            Dim bytes As Byte() = System.Text.Encoding.UTF8.GetBytes(value)
+            Dim count As Integer = Math.Min(bytes.Length, 30)
+            While count > 0 AndAlso count < bytes.Length AndAlso (bytes(count) And &HC0) = &H80
+                count -= 1
+            End While
+            Array.Copy(bytes, 0, LeagueData, 76, count)
         End Set
     End Property
     Public Property ActivationName() As Boolean
