@@ -23,7 +23,8 @@ Public Class Team10DB
             For i As Integer = 0 To 28
                 teamDBData(i) = 0
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamDBData, 0)
+            Dim charsUsed, bytesUsed As Integer, completed As Boolean
+            System.Text.Encoding.UTF8.GetEncoder().Convert(value.ToCharArray(), 0, value.Length, teamDBData, 0, 29, True, charsUsed, bytesUsed, completed)
         End Set
     End Property
     ''' <summary>
@@ -37,7 +38,8 @@ Public Class Team10DB
             For i As Integer = 74 To 102
                 teamDBData(i) = 0
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamDBData, 74)
+            Dim charsUsed, bytesUsed As Integer, completed As Boolean
+            System.Text.Encoding.UTF8.GetEncoder().Convert(value.ToCharArray(), 0, value.Length, teamDBData, 74, 29, True, charsUsed, bytesUsed, completed)
         End Set
     End Property
 #End Region
