@@ -14,7 +14,12 @@ Public Class League09OF2
             For i As Integer = 76 To 105
                 LeagueData2(i) = &H0
             Next
-            Text.Encoding.UTF8.GetBytes(value, 0, value.Length, LeagueData2, 76)
+            Dim NameBytes As Byte() = Text.Encoding.UTF8.GetBytes(value)
+            Dim NameLength As Integer = Math.Min(NameBytes.Length, 30)
+            Do While NameLength > 0 AndAlso NameLength < NameBytes.Length AndAlso (NameBytes(NameLength) And &HC0) = &H80
+                NameLength -= 1
+            Loop
+            Array.Copy(NameBytes, 0, LeagueData2, 76, NameLength)
         End Set
     End Property
 
