@@ -16,7 +16,11 @@ Public Class Stadium09OF2
                 StadiumData2(i) = &H0
             Next
             ' &H61 is offset 97, the field's first byte.
-            Text.Encoding.UTF8.GetBytes(value, 0, value.Length, StadiumData2, &H61)
+            Dim NameLength As Integer = value.Length
+            While Text.Encoding.UTF8.GetByteCount(value.Substring(0, NameLength)) > 30
+                NameLength -= 1
+            End While
+            Text.Encoding.UTF8.GetBytes(value, 0, NameLength, StadiumData2, &H61)
         End Set
     End Property
 End Class
