@@ -34,7 +34,7 @@ Public Class Team09OF2
             For i1 As Integer = 70 To 98
                 teamData2(i1) = 0
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamData2, 70)
+            System.Text.Encoding.UTF8.GetEncoder().Convert(value.ToCharArray(), 0, value.Length, teamData2, 70, 29, True, 0, 0, False)
         End Set
     End Property
 
@@ -49,7 +49,7 @@ Public Class Team09OF2
             For i1 As Integer = 140 To 142
                 teamData2(i1) = 0
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamData2, 140)
+            System.Text.Encoding.UTF8.GetEncoder().Convert(value.ToCharArray(), 0, value.Length, teamData2, 140, 3, True, 0, 0, False)
         End Set
     End Property
 
