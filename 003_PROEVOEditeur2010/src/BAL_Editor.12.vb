@@ -237,9 +237,7 @@ Partial Public Class BAL_Editor
 
     Private Sub CheckBoxMarquage_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxMarquage.CheckedChanged
 
-        ' Unlike the other card handlers, this one leaves Count_Cards unchanged in both branches,
-        ' so ticking it changes only the styling and icon; Remaining_Cards is still called. Icon
-        ' on Label176, marker Label602.
+        ' Icon on Label176, marker Label602.
         If CheckBoxMarquage.Checked Then
 
             CheckBoxMarquage.Font = New Font("Arial", 9, FontStyle.Bold)
@@ -248,6 +246,8 @@ Partial Public Class BAL_Editor
 
             Label602.Enabled = True
 
+            Count_Cards += 1
+
         Else
 
             CheckBoxMarquage.Font = Font
@@ -255,6 +255,8 @@ Partial Public Class BAL_Editor
             Label176.ImageIndex = -1
 
             Label602.Enabled = False
+
+            Count_Cards -= 1
 
         End If
 
