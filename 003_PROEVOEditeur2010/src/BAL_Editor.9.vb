@@ -132,9 +132,10 @@ Partial Public Class BAL_Editor
                 Next
             End If
 
-            ' The hair lookup depends on HasLinkedFace2. Any mode other than Special disables both
-            ' combos and shows "None".
-            If plBALNow.HasLinkedFace2 Then
+            ' The hair lookup depends on HasLinkedHair2; an unlinked hair shows "None", and its combo
+            ' stays open while the face is linked. Any mode other than Special disables both combos
+            ' and shows "None".
+            If plBALNow.HasLinkedHair2 Then
                 ComboBoxSpecialHair.Enabled = True
                 If My.Settings.PathKitserver <> "" Then
                     scanface = My.Settings.PathKitserver & "\img\cv06.img\"
@@ -153,7 +154,7 @@ Partial Public Class BAL_Editor
                     Next
                 End If
             Else
-                ComboBoxSpecialHair.Enabled = False
+                ComboBoxSpecialHair.Enabled = plBALNow.HasLinkedFace2
                 TextBoxBinHair.Text = "None"
             End If
         Else
