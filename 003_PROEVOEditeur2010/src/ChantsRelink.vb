@@ -72,6 +72,10 @@ Public Class ChantsRelink
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        If String.IsNullOrEmpty(path) Then
+            MsgBox("Select a folder before !")
+            Exit Sub
+        End If
         Dim recherche As String = TextBox1.Text
         ' The slot text must be a whole number. Example: name "abc", slot 5 and three files give
         ' abc_5.adx, abc_6.adx and abc_7.adx, numbered in the order GetFiles returns them.
