@@ -33,7 +33,7 @@ Partial Public Class FIFAtoPES
         NUDVitMax.Value = Math.Round(51 + CInt(TextBoxPace.Text) * 2 + SI(MOYENNE(notesVitMax), 14.49, 2, 0) + SI(MOYENNE(notesVitMax), 15.49, 2, 0) + SI(MOYENNE(notesVitMax), 16.49, 2, 0) + SI(MOYENNE(notesVitMax), 17.49, 2, 0), 0)
         Dim notesAccel() As Integer = {CInt(TextBoxAcceleration.Text)}
         NUDAccel.Value = Math.Round(51 + CInt(TextBoxAcceleration.Text) * 2 + SI(MOYENNE(notesAccel), 14.49, 2, 0) + SI(MOYENNE(notesAccel), 15.49, 2, 0) + SI(MOYENNE(notesAccel), 16.49, 2, 0) + SI(MOYENNE(notesAccel), 17.49, 2, 0), 0)
-        Dim notesReac() As Integer = {CInt(TextBoxAnticipation.Text)}
+        Dim notesReac() As Integer = {CInt(TextBoxAnticipation.Text), CInt(TextBoxDecisions.Text)}
         ' Anticipation weighs 1.5 and Decisions 0.5, so an odd total of the two leaves a half. If
         ' the SI terms add a whole number, 14 and 13 give 51 + 27.5 = 78.5, which rounds to 78.
         ' Likewise, 15 and 12 give 79.5, which rounds to 80.
