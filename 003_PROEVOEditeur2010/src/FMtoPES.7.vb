@@ -565,7 +565,7 @@ Partial Public Class FMtoPES
                 Me.ComboCotePref.Enabled = False
 
 
-            Case "SWP"
+            Case "SWP", "CWP"
                 _Temp1 = 2
                 Me.ComboCotePref.Enabled = False
 
@@ -653,9 +653,9 @@ Partial Public Class FMtoPES
     ''' LightGray.
     ''' </summary>
     Private Sub TextBoxCorners_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxCorners.TextChanged
-        ' The text converts implicitly to Integer, so empty or non-numeric text throws on the
-        ' conversion.
-        Dim cornerVals As Integer = TextBoxCorners.Text
+        ' Empty or non-numeric text does not parse and leaves the previous ForeColor.
+        Dim cornerVals As Integer
+        If Not Integer.TryParse(TextBoxCorners.Text, cornerVals) Then Return
         ' A value of 0 or below, or above 20, matches no branch and keeps the previous ForeColor.
         If cornerVals >= 16 And cornerVals <= 20 Then
             Me.TextBoxCorners.ForeColor = Color.Blue
