@@ -36,7 +36,7 @@ Partial Public Class IMG_Explorer
             ToolStripStatusLabel1.Text = Full_Path_IMG
             ' Strips the file name from the full path and leaves the folder with its trailing
             ' separator. For example, "C:\Data\e_text.img" with "e_text.img" gives "C:\Data\".
-            Path_IMG = Full_Path_IMG.Replace(Filename_IMG, "")
+            Path_IMG = Full_Path_IMG.Substring(0, Full_Path_IMG.Length - Filename_IMG.Length)
 
             ' The fields and status label are set before reading, so they already name the new
             ' file even if the read fails.
@@ -70,7 +70,7 @@ Partial Public Class IMG_Explorer
             Full_Path_IMG = OpenFileDialog1.FileName
 
             ToolStripStatusLabel1.Text = Full_Path_IMG
-            Path_IMG = Full_Path_IMG.Replace(Filename_IMG, "")
+            Path_IMG = Full_Path_IMG.Substring(0, Full_Path_IMG.Length - Filename_IMG.Length)
 
             Read_IMG(OpenFileDialog1.FileName)
 
