@@ -29,6 +29,7 @@ Partial Public Class IMG_Explorer
         inputStream = New FileStream(imgFileName, FileMode.Open, FileAccess.Read)
 
         Dim _endianReader As New BinaryReader(inputStream)
+        Try
 
         'Check if file is AFS file
         tableOpenIMGFile = New DataTable
@@ -77,7 +78,7 @@ Partial Public Class IMG_Explorer
             ' The loop runs one step past the last entry. Steps 0 to MaxSubFIle - 1 each add one
             ' row and one list item. The final step (Case MaxSubFIle) adds nothing and only sets
             ' TailleMax of the last row. So table row i and list item i both describe entry i.
-            For i = 0 To MaxSubFIle
+            For i = 0 To If(MaxSubFIle = 0, -1, MaxSubFIle)
                 ToolStripProgressBar1.Maximum = MaxSubFIle
                 rowOpenIMGFile = tableOpenIMGFile.NewRow
 
@@ -112,15 +113,17 @@ Partial Public Class IMG_Explorer
                             ' this reads bytes 2-3 as a big-endian value. For example, bytes 2 =
                             ' 0x01 and 3 = 0x20 give 0x0120 = 288, and the "CRI" test then looks
                             ' at byte 289. Only the first two of the three bytes are used.
+                            ' Entries shorter than eight bytes are tested on a zero-padded copy.
+                            If SubFile_Niveau_0.Length < 8 Then Array.Resize(SubFile_Niveau_0, 8)
                             Dim UnzTest As Byte() = New Byte(2) {}
                             Buffer.BlockCopy(SubFile_Niveau_0, 3, UnzTest, 0, 1)
                             Buffer.BlockCopy(SubFile_Niveau_0, 2, UnzTest, 1, 1)
                             Dim UnzOffsetInt16 As Integer = BitConverter.ToUInt16(UnzTest, 0)
                             Dim UnzOffset As Integer = UnzOffsetInt16 + 1
 
-                            ' If the computed position is past the data, the "CRI" test falls back
-                            ' to the start of the entry.
-                            If UnzOffset >= SubFile_Niveau_0.Length Then
+                            ' If three bytes at the computed position do not fit in the data, the
+                            ' "CRI" test falls back to the start of the entry.
+                            If UnzOffset > SubFile_Niveau_0.Length - 3 Then
                                 UnzOffset = 0
                             End If
 
@@ -287,13 +290,14 @@ Partial Public Class IMG_Explorer
                             FileName = "unnamed_" & i & ".bin"
                             rowOpenIMGFile("Nom") = FileName
                         Else
+                            If SubFile_Niveau_0.Length < 8 Then Array.Resize(SubFile_Niveau_0, 8)
                             Dim UnzTest As Byte() = New Byte(2) {}
                             Buffer.BlockCopy(SubFile_Niveau_0, 3, UnzTest, 0, 1)
                             Buffer.BlockCopy(SubFile_Niveau_0, 2, UnzTest, 1, 1)
                             Dim UnzOffsetInt16 As Integer = BitConverter.ToUInt16(UnzTest, 0)
                             Dim UnzOffset As Integer = UnzOffsetInt16 + 1
 
-                            If UnzOffset >= SubFile_Niveau_0.Length Then
+                            If UnzOffset > SubFile_Niveau_0.Length - 3 Then
                                 UnzOffset = 0
                             End If
 
@@ -431,8 +435,10 @@ Partial Public Class IMG_Explorer
 
         End If
 
-        inputStream.Close()
-        _endianReader.Close()
+        Finally
+            inputStream.Close()
+            _endianReader.Close()
+        End Try
 
         Info_IMG()
         Show_Tables.DataGridView1.DataSource = tableOpenIMGFile
@@ -669,6 +675,7 @@ Partial Public Class IMG_Explorer
             End With
 
             ListViewIMG.Items(sel_bin).Selected = True
+            inputStream.Close()
 
         Next item
 
