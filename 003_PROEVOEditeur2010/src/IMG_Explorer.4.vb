@@ -150,7 +150,13 @@ Partial Public Class IMG_Explorer
         ' The second argument opens the provider read-only, so edits in the hex view are never
         ' written back to the file.
         dataProvider = New Be.Windows.Forms.DynamicFileByteProvider(filename, True)
+        SetHexProvider(dataProvider)
+    End Sub
+
+    Private Sub SetHexProvider(ByVal dataProvider As Be.Windows.Forms.DynamicFileByteProvider)
+        Dim oldProvider As IDisposable = TryCast(hexBox.ByteProvider, IDisposable)
         hexBox.ByteProvider = dataProvider
+        If oldProvider IsNot Nothing AndAlso oldProvider IsNot dataProvider Then oldProvider.Dispose()
     End Sub
 
     Private Sub hexa_editor_decompress(ByVal filename As String)
@@ -160,7 +166,7 @@ Partial Public Class IMG_Explorer
             Case False
                 Dim dataProvider As Be.Windows.Forms.DynamicFileByteProvider
                 dataProvider = New Be.Windows.Forms.DynamicFileByteProvider(filename, True)
-                hexBox.ByteProvider = dataProvider
+                SetHexProvider(dataProvider)
             Case True
                 Select Case tableOpenIMGFile.Rows(sel_bin)("type").ToString
                     Case "Packed Multi Files"
@@ -174,14 +180,14 @@ Partial Public Class IMG_Explorer
 
                         Dim dataProvider As Be.Windows.Forms.DynamicFileByteProvider
                         dataProvider = New Be.Windows.Forms.DynamicFileByteProvider(filename, True)
-                        hexBox.ByteProvider = dataProvider
+                        SetHexProvider(dataProvider)
                     Case "Zlib High Compressed File"
                         ' This type is decompressed from SubFile_Niveau_0 in memory, not from the
                         ' file's current content.
                         mZlib.UncompressFile(SubFile_Niveau_0, filename)
                         Dim dataProvider As Be.Windows.Forms.DynamicFileByteProvider
                         dataProvider = New Be.Windows.Forms.DynamicFileByteProvider(filename, True)
-                        hexBox.ByteProvider = dataProvider
+                        SetHexProvider(dataProvider)
                 End Select
         End Select
     End Sub
