@@ -61,7 +61,7 @@ Partial Public Class Options
         Else
             PESSelect = New FolderBrowserDialog
             PESSelect.Description = "Select the Pro Evolution Soccer 2010 folder"
-            PESSelect.ShowDialog()
+            If PESSelect.ShowDialog() = DialogResult.Cancel Then Exit Sub
             ' The trailing backslash lets the later checks append "kitserver" and "pes2010.exe"
             ' directly.
             TextBoxPathPES2010.Text = PESSelect.SelectedPath + "\"
@@ -124,7 +124,7 @@ Partial Public Class Options
 
 
             KitserverSelect.Description = "Select the Kitserver folder !"
-            KitserverSelect.ShowDialog()
+            If KitserverSelect.ShowDialog() = DialogResult.Cancel Then Exit Sub
 
             TextBoxKitserver.Text = KitserverSelect.SelectedPath + "\"
             If (System.IO.File.Exists(TextBoxKitserver.Text + "config.txt") = True) Then
@@ -155,7 +155,7 @@ Partial Public Class Options
 
             KitserverIMGSelect = New FolderBrowserDialog
             KitserverIMGSelect.Description = "Select the Kitserver IMG folder !"
-            KitserverIMGSelect.ShowDialog()
+            If KitserverIMGSelect.ShowDialog() = DialogResult.Cancel Then Exit Sub
 
             TextBoxKitserverIMG.Text = KitserverIMGSelect.SelectedPath + "\"
             Call TestFiles()
