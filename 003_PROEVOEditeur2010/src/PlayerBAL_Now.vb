@@ -1584,7 +1584,7 @@ Public Class PlayerBAL_Now
             Return False
         End Get
         Set(ByVal value As Boolean)
-            If value = True And playerDataBAL(148) < 71 Then
+            If value = True And playerDataBAL(148) <= 71 Then
                 playerDataBAL(148) += 128
             ElseIf value = False And playerDataBAL(148) > 71 Then
                 playerDataBAL(148) -= 128
@@ -3012,78 +3012,80 @@ Public Class PlayerBAL_Now
             Dim value1 As Integer = playerDataBAL(163)
             Dim value2 As Integer = playerDataBAL(215)
 
-            ' HasLinkedFace2 and HasLinkedHair2 are decoded from the current bytes 163 and 215 at
-            ' the moment of each call, not from HasLinkedFace3 or HasLinkedHair3.
+            ' The Special rows take the link choice from HasLinkedFace3 and HasLinkedHair3, as
+            ' stored by the HasLinkedFace2 and HasLinkedHair2 setters. The Scan rows decode
+            ' HasLinkedFace2 and HasLinkedHair2 from the current bytes 163 and 215 at the moment
+            ' of each call.
             If value = "Special" Then
                 If value1 >= 1 And value1 <= 8 And (value2 >= 0 And value2 < 32) Then
-                    If HasLinkedFace2 = True And HasLinkedHair2 = True Then
+                    If HasLinkedFace3 = True And HasLinkedHair3 = True Then
                         playerDataBAL(163) = CByte(playerDataBAL(163) + 80)
                         playerDataBAL(215) = CByte(0)
-                    ElseIf HasLinkedFace2 = True And HasLinkedHair2 = False Then
+                    ElseIf HasLinkedFace3 = True And HasLinkedHair3 = False Then
                         playerDataBAL(163) = CByte(playerDataBAL(163) + 16)
                         playerDataBAL(215) = CByte(0)
                     End If
                 ElseIf value1 >= 1 And value1 <= 8 And (value2 >= 96 And value2 < 128) Then
-                    If HasLinkedFace2 = True And HasLinkedHair2 = True Then
+                    If HasLinkedFace3 = True And HasLinkedHair3 = True Then
                         playerDataBAL(163) = CByte(playerDataBAL(163) + 80)
                         playerDataBAL(215) = CByte(0)
-                    ElseIf HasLinkedFace2 = True And HasLinkedHair2 = False Then
+                    ElseIf HasLinkedFace3 = True And HasLinkedHair3 = False Then
                         playerDataBAL(163) = CByte(playerDataBAL(163) + 16)
                         playerDataBAL(215) = CByte(0)
                     End If
                 ElseIf value1 >= 129 And value1 <= 144 And (value2 >= 0 And value2 < 32) Then
-                    If HasLinkedFace2 = True And HasLinkedHair2 = True Then
+                    If HasLinkedFace3 = True And HasLinkedHair3 = True Then
                         playerDataBAL(163) = CByte(playerDataBAL(163) + 80)
                         playerDataBAL(215) = CByte(0)
-                    ElseIf HasLinkedFace2 = True And HasLinkedHair2 = False Then
+                    ElseIf HasLinkedFace3 = True And HasLinkedHair3 = False Then
                         playerDataBAL(163) = CByte(playerDataBAL(163) + 16)
                         playerDataBAL(215) = CByte(0)
                     End If
                 ElseIf value1 >= 129 And value1 <= 144 And (value2 >= 96 And value2 < 128) Then
-                    If HasLinkedFace2 = True And HasLinkedHair2 = True Then
+                    If HasLinkedFace3 = True And HasLinkedHair3 = True Then
                         playerDataBAL(163) = CByte(playerDataBAL(163) + 80)
                         playerDataBAL(215) = CByte(0)
-                    ElseIf HasLinkedFace2 = True And HasLinkedHair2 = False Then
+                    ElseIf HasLinkedFace3 = True And HasLinkedHair3 = False Then
                         playerDataBAL(163) = CByte(playerDataBAL(163) + 16)
                         playerDataBAL(215) = CByte(0)
                     End If
                 ElseIf value2 = 128 Then
-                    If HasLinkedFace2 = True And HasLinkedHair2 = True Then
+                    If HasLinkedFace3 = True And HasLinkedHair3 = True Then
                         playerDataBAL(163) = CByte(playerDataBAL(163) + 80)
                         playerDataBAL(215) = CByte(0)
-                    ElseIf HasLinkedFace2 = True And HasLinkedHair2 = False Then
+                    ElseIf HasLinkedFace3 = True And HasLinkedHair3 = False Then
                         playerDataBAL(163) = CByte(playerDataBAL(163) + 16)
                         playerDataBAL(215) = CByte(0)
                     End If
                 ElseIf value1 >= 33 And value1 <= 40 And (value2 >= 0 And value2 < 32) Then
-                    If HasLinkedFace2 = True And HasLinkedHair2 = True Then
+                    If HasLinkedFace3 = True And HasLinkedHair3 = True Then
                         playerDataBAL(163) = CByte(playerDataBAL(163) + 80 - 32)
                         playerDataBAL(215) = CByte(0)
-                    ElseIf HasLinkedFace2 = True And HasLinkedHair2 = False Then
+                    ElseIf HasLinkedFace3 = True And HasLinkedHair3 = False Then
                         playerDataBAL(163) = CByte(playerDataBAL(163) + 16 - 32)
                         playerDataBAL(215) = CByte(0)
                     End If
                 ElseIf value1 >= 161 And value1 <= 168 And (value2 >= 0 And value2 < 32) Then
-                    If HasLinkedFace2 = True And HasLinkedHair2 = True Then
+                    If HasLinkedFace3 = True And HasLinkedHair3 = True Then
                         playerDataBAL(163) = CByte(playerDataBAL(163) + 80 - 160)
                         playerDataBAL(215) = CByte(0)
-                    ElseIf HasLinkedFace2 = True And HasLinkedHair2 = False Then
+                    ElseIf HasLinkedFace3 = True And HasLinkedHair3 = False Then
                         playerDataBAL(163) = CByte(playerDataBAL(163) + 16 - 160)
                         playerDataBAL(215) = CByte(0)
                     End If
                 ElseIf value1 >= 97 And value1 <= 104 And (value2 >= 0 And value2 < 32) Then
-                    If HasLinkedFace2 = True And HasLinkedHair2 = True Then
+                    If HasLinkedFace3 = True And HasLinkedHair3 = True Then
                         playerDataBAL(163) = CByte(playerDataBAL(163) + 80 - 96)
                         playerDataBAL(215) = CByte(0)
-                    ElseIf HasLinkedFace2 = True And HasLinkedHair2 = False Then
+                    ElseIf HasLinkedFace3 = True And HasLinkedHair3 = False Then
                         playerDataBAL(163) = CByte(playerDataBAL(163) + 16 - 96)
                         playerDataBAL(215) = CByte(0)
                     End If
                 ElseIf value1 >= 225 And value1 <= 232 And (value2 >= 0 And value2 < 32) Then
-                    If HasLinkedFace2 = True And HasLinkedHair2 = True Then
+                    If HasLinkedFace3 = True And HasLinkedHair3 = True Then
                         playerDataBAL(163) = CByte(playerDataBAL(163) + 80 - 224)
                         playerDataBAL(215) = CByte(0)
-                    ElseIf HasLinkedFace2 = True And HasLinkedHair2 = False Then
+                    ElseIf HasLinkedFace3 = True And HasLinkedHair3 = False Then
                         playerDataBAL(163) = CByte(playerDataBAL(163) + 16 - 224)
                         playerDataBAL(215) = CByte(0)
                     End If
@@ -3284,7 +3286,7 @@ Public Class PlayerBAL_Now
             ' 5-7, because byte 0xCC is below 0x100.
             If part5 = 1 Then Return (playerDataBAL(&HCC) + &H100) \ &H20
             If part5 = 2 Then Return (playerDataBAL(&HCC) + &H200) \ &H20
-            If part5 = 3 Then Return (playerDataBAL(&HCC) + &H301) \ &H20
+            If part5 = 3 Then Return (playerDataBAL(&HCC) + &H300) \ &H20
             Return value2
         End Get
         Set(ByVal value As Integer)
@@ -3408,7 +3410,7 @@ Public Class PlayerBAL_Now
                 ElseIf value >= 24 And value <= 31 Then
                     playerDataBAL(&HCC) = CByte(playerDataBAL(&HCC) - (value1 * &H20 + &H300) + (value * &H20))
                 End If
-            ElseIf part5 = 2 Then
+            ElseIf part5 = 2 Or part5 = 3 Then
                 'value = 0-7
                 If value = 0 Then
                     playerDataBAL(&HCC) = CByte(playerDataBAL(&HCC) - value1 * &H20 + (value * &H20))
