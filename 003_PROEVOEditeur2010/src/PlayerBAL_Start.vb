@@ -40,10 +40,10 @@ Public Class PlayerBAL_Start
             For i As Integer = 4 To 49
                 playerDataBALStart(i) = 0
             Next
-            ' Only the array end bounds this write. Value must encode to at most 46 UTF-8 bytes,
-            ' and non-ASCII characters take two or more, or it runs into PlayerName2. Nothing
-            ' throws ArgumentNullException.
-            Encoding.UTF8.GetBytes(value, 0, value.Length, playerDataBALStart, 4)
+            ' Only the whole characters whose UTF-8 form fits in the 46 bytes are kept, and
+            ' non-ASCII characters take two or more, so a longer name is cut short and PlayerName2
+            ' stays intact. A value of Nothing throws.
+            Encoding.UTF8.GetEncoder().Convert(value.ToCharArray(), 0, value.Length, playerDataBALStart, 4, 46, True, 0, 0, False)
 
         End Set
     End Property
@@ -73,8 +73,8 @@ Public Class PlayerBAL_Start
             For i As Integer = 96 To 111
                 playerDataBALStart(i) = 0
             Next
-            ' At most 16 UTF-8 bytes, or it runs into CallName at 112.
-            Encoding.UTF8.GetBytes(value, 0, value.Length, playerDataBALStart, 96)
+            ' Cut to the 16 bytes, so CallName at 112 stays intact.
+            Encoding.UTF8.GetEncoder().Convert(value.ToCharArray(), 0, value.Length, playerDataBALStart, 96, 16, True, 0, 0, False)
         End Set
     End Property
 
@@ -108,7 +108,7 @@ Public Class PlayerBAL_Start
             ' Only -1 and 0 change anything, and -1 adds 8 only while the byte is 0.
             If value = -1 And playerDataBALStart(115) <= 0 Then
                 playerDataBALStart(115) += 8
-            ElseIf value = 0 And playerDataBALStart(115) > 0 Then
+            ElseIf value = 0 And playerDataBALStart(115) >= 8 Then
                 playerDataBALStart(115) -= 8
             End If
         End Set
@@ -311,8 +311,8 @@ Public Class PlayerBAL_Start
     Public Property Reputation() As Integer
         Get
             ' The Mod chain reduces to byte 149 Mod 8, so Reputation is bits 0-2 (0-7). The setter
-            ' writes the whole of byte 149, which also holds Cruyff_Turn (bit 5) and FlipFlap (bit
-            ' 6), so set those after Reputation.
+            ' replaces only bits 0-2 of byte 149, which also holds Cruyff_Turn (bit 5) and FlipFlap
+            ' (bit 6).
             Dim Temp1 As Integer = playerDataBALStart(149) Mod 128
             Dim Temp2 As Integer = Temp1 Mod 64
             Dim Temp3 As Integer = Temp2 Mod 32
@@ -324,7 +324,7 @@ Public Class PlayerBAL_Start
         End Get
         Set(ByVal value As Integer)
             ''32*n = dead spaced
-            playerDataBALStart(149) = value
+            playerDataBALStart(149) = playerDataBALStart(149) - playerDataBALStart(149) Mod 8 + value
         End Set
 
     End Property
@@ -1888,7 +1888,7 @@ Public Class PlayerBAL_Start
             End If
         End Get
         Set(ByVal value As Boolean)
-            If value = True AndAlso playerDataBALStart(148) < 71 Then
+            If value = True AndAlso playerDataBALStart(148) <= 71 Then
                 playerDataBALStart(148) += 128
             ElseIf value = False AndAlso playerDataBALStart(148) > 71 Then
                 playerDataBALStart(148) -= 128
@@ -3789,7 +3789,7 @@ Public Class PlayerBAL_Start
                         Case 24, 25, 26, 27, 28, 29, 30, 31
                             playerDataBALStart(204) = playerDataBALStart(204) - (Temp4 * 32 + 768) + (value) * 32
                     End Select
-                Case 2
+                Case 2, 3
                     Select Case value
                         Case 0, 1, 2, 3, 4, 5, 6, 7
                             playerDataBALStart(204) = playerDataBALStart(204) - Temp4 * 32 + (value) * 32
