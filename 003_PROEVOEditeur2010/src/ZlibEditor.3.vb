@@ -92,8 +92,8 @@ Partial Public Class ZlibEditor
         rowOpenIMGFile = tableOpenIMGFile.NewRow()
 
         ' Bytes 3 to 7 must spell WESYS, so the file must be at least 8 bytes long; a shorter file
-        ' makes GetString throw before any other check runs.
-        If unicodeEncoding.GetString(source, 3, 5) = "WESYS" Then
+        ' skips this check and goes on to the other checks.
+        If source.Length >= 8 AndAlso unicodeEncoding.GetString(source, 3, 5) = "WESYS" Then
             ' Byte 2 together with byte 1 picks the kind: 0/1 is multi, 1/0 packed, 1/1 packed
             ' multi, and any other pair is a system file.
             Select Case source(2)
@@ -134,12 +134,12 @@ Partial Public Class ZlibEditor
                     FName = "unnamed_" & index & ".bin"
                     rowOpenIMGFile("Nom") = FName
             End Select
-        ElseIf unicodeEncoding.GetString(source, 0, 4) = "@UTF" Then
+        ElseIf source.Length >= 4 AndAlso unicodeEncoding.GetString(source, 0, 4) = "@UTF" Then
             FileType = "CSB Multi Audio File"
             rowOpenIMGFile("Type") = FileType
             FName = "unnamed_" & index & ".csb"
             rowOpenIMGFile("Nom") = FName
-        ElseIf BitConverter.ToUInt16(source, 0) = &H9C78 Then
+        ElseIf source.Length >= 2 AndAlso BitConverter.ToUInt16(source, 0) = &H9C78 Then
             FileType = "Zlib High Compressed File"
             rowOpenIMGFile("Type") = FileType
             FName = "unnamed_" & index & ".bin"
