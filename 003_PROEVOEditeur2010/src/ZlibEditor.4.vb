@@ -89,7 +89,7 @@ Partial Public Class ZlibEditor
                     If len5 = 0 Then
                         ' ReDim takes an upper bound, so the Else branch gives exactly len5 bytes.
                         ' For example, Taille 2048 gives indices 0..2047.
-                        ReDim FileTmp(len5)
+                        ReDim FileTmp(-1)
                     Else
                         ReDim FileTmp(len5 - 1)
                     End If
@@ -108,7 +108,7 @@ Partial Public Class ZlibEditor
                     off4 = CInt(tableOpenIMG2File.Rows(sel_bin2)("Offset"))
                     len4 = CInt(tableOpenIMG2File.Rows(sel_bin2)("Taille"))
                     If len4 = 0 Then
-                        ReDim FileTmp(len4)
+                        ReDim FileTmp(-1)
                     Else
                         ReDim FileTmp(len4 - 1)
                     End If
@@ -253,8 +253,8 @@ Partial Public Class ZlibEditor
             Case "Zlib High Compressed File"
                 Label3.Text = "Zlib High Compressed File"
                 Label4.Text = "Size : " & IMG_Explorer.GetDisplayBytes(SubFile_Niveau_1.Length)
-                Label5.Text = "Compressed : " & IMG_Explorer.GetDisplayBytes(BitConverter.ToUInt32(SubFile_Niveau_1, 8))
-                Label6.Text = "Decompressed : " & IMG_Explorer.GetDisplayBytes(BitConverter.ToUInt32(SubFile_Niveau_1, 12))
+                Label5.Text = "Compressed : " & IMG_Explorer.GetDisplayBytes(SubFile_Niveau_1.Length)
+                Label6.Text = "Decompressed : " & IMG_Explorer.GetDisplayBytes(Unz_SubFile_Niveau_1.Length)
                 ' Unlike "Packed File", this type also reports a subfile count, taken from the
                 ' first four decompressed bytes.
                 Label7.Text = "Subfiles : " & BitConverter.ToUInt32(Unz_SubFile_Niveau_1, 0)
