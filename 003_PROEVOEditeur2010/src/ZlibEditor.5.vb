@@ -34,9 +34,9 @@ Partial Public Class ZlibEditor
                     fileOffset = tableOpenIMG3File.Rows(Me.sel_bin3).Item("Offset")
                     fileSize = tableOpenIMG3File.Rows(Me.sel_bin3).Item("Taille")
                     ' ReDim takes the upper index, not the length, so fileSize - 1 gives exactly
-                    ' fileSize bytes. A size of 0 gives a one-byte buffer.
+                    ' fileSize bytes. A size of 0 gives an empty buffer.
                     If fileSize = 0 Then
-                        ReDim FileTmp(fileSize)
+                        ReDim FileTmp(-1)
                     Else
                         ReDim FileTmp(fileSize - 1)
                     End If
@@ -50,6 +50,7 @@ Partial Public Class ZlibEditor
                     ' A packed single file holds one entry, so the whole decompressed level-1
                     ' buffer is the level-2 entry and the table offsets are not used.
                     SubFile_Niveau_2 = Unz_SubFile_Niveau_1
+                    FileTmp = Unz_SubFile_Niveau_1
 
                 Case Else
                     ' For other container types the table offsets count from the start of the raw
@@ -58,7 +59,7 @@ Partial Public Class ZlibEditor
                     fileOffset = tableOpenIMG3File.Rows(Me.sel_bin3).Item("Offset")
                     fileSize = tableOpenIMG3File.Rows(Me.sel_bin3).Item("Taille")
                     If fileSize = 0 Then
-                        ReDim FileTmp(fileSize)
+                        ReDim FileTmp(-1)
                     Else
                         ReDim FileTmp(fileSize - 1)
                     End If
