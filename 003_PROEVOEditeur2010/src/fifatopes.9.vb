@@ -46,7 +46,7 @@ Partial Public Class FIFAtoPES
         NUDAccel.Value = Math.Round(51 + CInt(TextBoxAcceleration.Text) * 2 + (SI(MOYENNE({CInt(TextBoxAcceleration.Text)}), 14.49, 2, 0)) + (SI(MOYENNE({CInt(TextBoxAcceleration.Text)}), 15.49, 2, 0)) + (SI(MOYENNE({CInt(TextBoxAcceleration.Text)}), 16.49, 2, 0)) + (SI(MOYENNE({CInt(TextBoxAcceleration.Text)}), 17.49, 2, 0)), 0)
 
         'Anticipation FM * 1.5 + Decisions FM * 0.5 = REACTION PES
-        NUDReac.Value = Math.Round(51 + CInt(TextBoxAnticipation.Text) * 1.5 + CInt(TextBoxDecisions.Text) * 0.5 + (SI(MOYENNE({CInt(TextBoxAnticipation.Text)}), 14.49, 2, 0)) + (SI(MOYENNE({CInt(TextBoxAnticipation.Text)}), 15.49, 2, 0)) + (SI(MOYENNE({CInt(TextBoxAnticipation.Text)}), 16.49, 2, 0)) + (SI(MOYENNE({CInt(TextBoxAnticipation.Text)}), 17.49, 2, 0)), 0)
+        NUDReac.Value = Math.Round(51 + CInt(TextBoxAnticipation.Text) * 1.5 + CInt(TextBoxDecisions.Text) * 0.5 + (SI(MOYENNE({CInt(TextBoxAnticipation.Text), CInt(TextBoxDecisions.Text)}), 14.49, 2, 0)) + (SI(MOYENNE({CInt(TextBoxAnticipation.Text), CInt(TextBoxDecisions.Text)}), 15.49, 2, 0)) + (SI(MOYENNE({CInt(TextBoxAnticipation.Text), CInt(TextBoxDecisions.Text)}), 16.49, 2, 0)) + (SI(MOYENNE({CInt(TextBoxAnticipation.Text), CInt(TextBoxDecisions.Text)}), 17.49, 2, 0)), 0)
 
         ' Math.Round on a Double uses round-half-to-even by default. Whole-number weights never
         ' produce a fraction here, but the weighted formulas can. For example, a total of 80.5
