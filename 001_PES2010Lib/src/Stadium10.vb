@@ -18,7 +18,7 @@ Public Class Stadium10
             Next
 
             'Add the string
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, StadiumData, 97)
+            System.Text.Encoding.UTF8.GetEncoder().Convert(value.ToCharArray(), 0, value.Length, StadiumData, 97, 30, True, 0, 0, False)
         End Set
     End Property
 End Class

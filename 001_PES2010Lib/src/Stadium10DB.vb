@@ -15,12 +15,12 @@ Public Class Stadium10DB
             'Reset the string to 0
             For i As Integer = 137 To 235
                 ' Zeroing first leaves no stale characters. Non-ASCII characters take two to four
-                ' UTF-8 bytes each, and all of them must fit in the 99 bytes.
+                ' UTF-8 bytes each; only the whole characters that fit in the 99 bytes are written.
                 StadiumDataDB(i) = &H0
             Next
 
             'Add the string
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, StadiumDataDB, 137)
+            System.Text.Encoding.UTF8.GetEncoder().Convert(value.ToCharArray(), 0, value.Length, StadiumDataDB, 137, 99, True, 0, 0, False)
         End Set
     End Property
 

@@ -38,10 +38,10 @@ Public Class Team10
             For i As Integer = 0 To 28
                 teamData(i) = 0
             Next
-            ' The value is not shortened, so its UTF-8 form must fit in 29 bytes. Any surplus runs
-            ' into the bytes after the slot, or raises an exception past the end of the array.
-            ' Passing Nothing as the value raises an exception.
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamData, 0)
+            ' Only the whole characters whose UTF-8 form fits in the 29 bytes are written, so a
+            ' longer name is cut short and the bytes after the slot stay intact. Passing Nothing
+            ' as the value raises an exception.
+            System.Text.Encoding.UTF8.GetEncoder().Convert(value.ToCharArray(), 0, value.Length, teamData, 0, 29, True, 0, 0, False)
         End Set
     End Property
     Public Property TeamName_French() As String
@@ -52,7 +52,7 @@ Public Class Team10
             For i As Integer = 70 To 98
                 teamData(i) = 0
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamData, 70)
+            System.Text.Encoding.UTF8.GetEncoder().Convert(value.ToCharArray(), 0, value.Length, teamData, 70, 29, True, 0, 0, False)
         End Set
     End Property
     Public Property TeamName_German() As String
@@ -63,7 +63,7 @@ Public Class Team10
             For i As Integer = 140 To 168
                 teamData(i) = 0
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamData, 140)
+            System.Text.Encoding.UTF8.GetEncoder().Convert(value.ToCharArray(), 0, value.Length, teamData, 140, 29, True, 0, 0, False)
         End Set
     End Property
     Public Property TeamName_Italian() As String
@@ -74,7 +74,7 @@ Public Class Team10
             For i As Integer = 210 To 238
                 teamData(i) = 0
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamData, 210)
+            System.Text.Encoding.UTF8.GetEncoder().Convert(value.ToCharArray(), 0, value.Length, teamData, 210, 29, True, 0, 0, False)
         End Set
     End Property
     Public Property TeamName_Spanish() As String
@@ -85,7 +85,7 @@ Public Class Team10
             For i As Integer = 280 To 308
                 teamData(i) = 0
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamData, 280)
+            System.Text.Encoding.UTF8.GetEncoder().Convert(value.ToCharArray(), 0, value.Length, teamData, 280, 29, True, 0, 0, False)
         End Set
     End Property
     Public Property TeamName_Japanese() As String
@@ -96,7 +96,7 @@ Public Class Team10
             For i As Integer = 350 To 378
                 teamData(i) = 0
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamData, 350)
+            System.Text.Encoding.UTF8.GetEncoder().Convert(value.ToCharArray(), 0, value.Length, teamData, 350, 29, True, 0, 0, False)
         End Set
     End Property
     Public Property TeamName_Korean() As String
@@ -107,7 +107,7 @@ Public Class Team10
             For i As Integer = 420 To 448
                 teamData(i) = 0
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamData, 420)
+            System.Text.Encoding.UTF8.GetEncoder().Convert(value.ToCharArray(), 0, value.Length, teamData, 420, 29, True, 0, 0, False)
         End Set
     End Property
     Public Property TeamName_Chinese() As String
@@ -118,7 +118,7 @@ Public Class Team10
             For i As Integer = 490 To 518
                 teamData(i) = 0
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamData, 490)
+            System.Text.Encoding.UTF8.GetEncoder().Convert(value.ToCharArray(), 0, value.Length, teamData, 490, 29, True, 0, 0, False)
         End Set
     End Property
     Public Property TeamName_USA() As String
@@ -129,7 +129,7 @@ Public Class Team10
             For i As Integer = 560 To 588
                 teamData(i) = 0
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamData, 560)
+            System.Text.Encoding.UTF8.GetEncoder().Convert(value.ToCharArray(), 0, value.Length, teamData, 560, 29, True, 0, 0, False)
         End Set
     End Property
     Public Property TeamName_Polish() As String
@@ -140,7 +140,7 @@ Public Class Team10
             For i As Integer = 630 To 658
                 teamData(i) = 0
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamData, 630)
+            System.Text.Encoding.UTF8.GetEncoder().Convert(value.ToCharArray(), 0, value.Length, teamData, 630, 29, True, 0, 0, False)
         End Set
     End Property
     Public Property TeamName_Portugues() As String
@@ -151,7 +151,7 @@ Public Class Team10
             For i As Integer = 700 To 728
                 teamData(i) = 0
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamData, 700)
+            System.Text.Encoding.UTF8.GetEncoder().Convert(value.ToCharArray(), 0, value.Length, teamData, 700, 29, True, 0, 0, False)
         End Set
     End Property
     Public Property TeamName_Mexican() As String
@@ -162,7 +162,7 @@ Public Class Team10
             For i As Integer = 770 To 798
                 teamData(i) = 0
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamData, 770)
+            System.Text.Encoding.UTF8.GetEncoder().Convert(value.ToCharArray(), 0, value.Length, teamData, 770, 29, True, 0, 0, False)
         End Set
     End Property
     Public Property TeamName_Russian() As String
@@ -173,7 +173,7 @@ Public Class Team10
             For i As Integer = 840 To 868
                 teamData(i) = 0
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamData, 840)
+            System.Text.Encoding.UTF8.GetEncoder().Convert(value.ToCharArray(), 0, value.Length, teamData, 840, 29, True, 0, 0, False)
         End Set
     End Property
     Public Property TeamName_Greek() As String
@@ -184,7 +184,7 @@ Public Class Team10
             For i As Integer = 910 To 938
                 teamData(i) = 0
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamData, 910)
+            System.Text.Encoding.UTF8.GetEncoder().Convert(value.ToCharArray(), 0, value.Length, teamData, 910, 29, True, 0, 0, False)
         End Set
     End Property
     Public Property TeamName_Swedish() As String
@@ -195,7 +195,7 @@ Public Class Team10
             For i As Integer = 980 To 1008
                 teamData(i) = 0
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamData, 980)
+            System.Text.Encoding.UTF8.GetEncoder().Convert(value.ToCharArray(), 0, value.Length, teamData, 980, 29, True, 0, 0, False)
         End Set
     End Property
     Public Property TeamName_Dutch() As String
@@ -206,7 +206,7 @@ Public Class Team10
             For i As Integer = 1050 To 1078
                 teamData(i) = 0
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamData, 1050)
+            System.Text.Encoding.UTF8.GetEncoder().Convert(value.ToCharArray(), 0, value.Length, teamData, 1050, 29, True, 0, 0, False)
         End Set
     End Property
 #End Region
@@ -222,7 +222,7 @@ Public Class Team10
             For i As Integer = 1120 To 1122
                 teamData(i) = 0
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamData, 1120)
+            System.Text.Encoding.UTF8.GetEncoder().Convert(value.ToCharArray(), 0, value.Length, teamData, 1120, 3, True, 0, 0, False)
         End Set
     End Property
     ''' <summary>
