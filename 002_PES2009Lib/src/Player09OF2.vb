@@ -38,10 +38,10 @@ Public Class Player09OF2
             For i = 50 To 95
                 Me.playerData2(i) = 0
             Next
-            ' The encoded name must fit in 46 bytes. Characters outside ASCII take two or more
-            ' bytes each. A null value throws on value.Length, and an empty string leaves the
-            ' field all zeros.
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, Me.playerData2, 50)
+            ' Only the whole characters whose UTF-8 form fits in the 46 bytes are written.
+            ' Characters outside ASCII take two or more bytes each. A null value throws on
+            ' value.Length, and an empty string leaves the field all zeros.
+            System.Text.Encoding.UTF8.GetEncoder().Convert(value.ToCharArray(), 0, value.Length, Me.playerData2, 50, 46, True, 0, 0, False)
         End Set
     End Property
     Public Property ShirtName() As String
@@ -54,8 +54,8 @@ Public Class Player09OF2
             For i = 96 To 111
                 Me.playerData2(i) = 0
             Next
-            ' The UTF-8 bytes must fit in the 16 bytes at 96 to 111, as with PlayerName.
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, Me.playerData2, 96)
+            ' Cut to the 16 bytes at 96 to 111, as with PlayerName.
+            System.Text.Encoding.UTF8.GetEncoder().Convert(value.ToCharArray(), 0, value.Length, Me.playerData2, 96, 16, True, 0, 0, False)
         End Set
     End Property
     Public Property CallName() As Integer
