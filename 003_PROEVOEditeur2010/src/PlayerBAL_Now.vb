@@ -34,7 +34,7 @@ Public Class PlayerBAL_Now
     ''' <summary>
     ''' Bytes 4-49 form a 46-byte UTF-8 field padded with zero bytes. The getter cuts at the first
     ''' zero, so a name of exactly 46 bytes with no terminator still reads whole. Invalid byte
-    ''' sequences decode to U+FFFD.
+    ''' sequences decode to U+FFFD. The setter writes only the whole characters that fit.
     ''' </summary>
     Property PlayerName12() As String
         Get
@@ -49,7 +49,7 @@ Public Class PlayerBAL_Now
                 playerDataBAL(i) = CByte(0)
             Next
             '//now copy content
-            Encoding.UTF8.GetBytes(value, 0, value.Length, playerDataBAL, 4)
+            Encoding.UTF8.GetEncoder().Convert(value.ToCharArray(), 0, value.Length, playerDataBAL, 4, 46, True, 0, 0, False)
         End Set
     End Property
 
@@ -68,13 +68,13 @@ Public Class PlayerBAL_Now
                 playerDataBAL(i) = CByte(0)
             Next
             '//now copy content
-            Encoding.UTF8.GetBytes(value, 0, value.Length, playerDataBAL, 50)
+            Encoding.UTF8.GetEncoder().Convert(value.ToCharArray(), 0, value.Length, playerDataBAL, 50, 46, True, 0, 0, False)
         End Set
     End Property
 
     ''' <summary>
     ''' Bytes 96-111, a 16-byte zero-padded UTF-8 field. Spaces are trimmed from both ends on read
-    ''' only, and the setter must keep the encoding within 16 bytes.
+    ''' only, and the setter cuts the encoding to 16 bytes.
     ''' </summary>
     Property ShirtName2() As String
         Get
@@ -88,7 +88,7 @@ Public Class PlayerBAL_Now
                 playerDataBAL(i) = CByte(0)
             Next
             '//now copy content
-            Encoding.UTF8.GetBytes(value, 0, value.Length, playerDataBAL, 96)
+            Encoding.UTF8.GetEncoder().Convert(value.ToCharArray(), 0, value.Length, playerDataBAL, 96, 16, True, 0, 0, False)
         End Set
     End Property
 

@@ -57,8 +57,8 @@ Public Class PlayerBAL_Start
             For i As Integer = 50 To 95
                 playerDataBALStart(i) = 0
             Next
-            ' At most 46 UTF-8 bytes, or it runs into ShirtName at 96.
-            Encoding.UTF8.GetBytes(value, 0, value.Length, playerDataBALStart, 50)
+            ' Cut to the 46 bytes, so ShirtName at 96 stays intact.
+            Encoding.UTF8.GetEncoder().Convert(value.ToCharArray(), 0, value.Length, playerDataBALStart, 50, 46, True, 0, 0, False)
 
         End Set
     End Property

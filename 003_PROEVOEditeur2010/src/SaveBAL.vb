@@ -12,9 +12,8 @@ Public Class SaveBAL
             Return System.Text.Encoding.UTF8.GetString(DataBAL, offset, length).Split(vbNullChar)(0)
         End Get
         Set(ByVal value As String)
-            Dim bytes As Byte() = System.Text.Encoding.UTF8.GetBytes(value)
             Array.Clear(DataBAL, offset, length)
-            Buffer.BlockCopy(bytes, 0, DataBAL, offset, Math.Min(bytes.Length, length))
+            System.Text.Encoding.UTF8.GetEncoder().Convert(value.ToCharArray(), 0, value.Length, DataBAL, offset, length, True, 0, 0, False)
         End Set
     End Property
 
