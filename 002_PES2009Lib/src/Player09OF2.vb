@@ -80,11 +80,11 @@ Public Class Player09OF2
             End If
         End Get
         Set(ByVal value As Integer)
-            ' Adds 8 only when the byte is 0 and subtracts 8 whenever it is nonzero, so byte 115
+            ' Adds 8 only when the byte is 0 and subtracts 8 only when it is 8 or more, so byte 115
             ' is expected to hold only 0 or 8. Values other than -1 and 0 change nothing.
             If value = -1 And Me.playerData2(115) <= 0 Then
                 Me.playerData2(115) += 8
-            ElseIf value = 0 And Me.playerData2(115) > 0 Then
+            ElseIf value = 0 And Me.playerData2(115) >= 8 Then
                 Me.playerData2(115) -= 8
             End If
         End Set

@@ -123,7 +123,7 @@ Public Class PlayerBAL_Now
             If value = -1 And playerDataBAL(115) <= 0 Then
                 playerDataBAL(115) += 8
             Else
-                If value = 0 And playerDataBAL(115) > 0 Then
+                If value = 0 And playerDataBAL(115) >= 8 Then
                     playerDataBAL(115) -= 8
                 End If
             End If
@@ -309,10 +309,9 @@ Public Class PlayerBAL_Now
             Return value5
         End Get
         Set(ByVal value As Integer)
-            ' Writes the whole byte, which clears Cruyff_Turn2 (bit 5) and FlipFlap2 (bit 6). Set
-            ' those after this. Example: 0x63 set to 4 becomes 0x04, and a value of 32 would turn
-            ' Cruyff_Turn2 on.
-            playerDataBAL(149) = CByte(value)
+            ' Replaces only bits 0-2, so Cruyff_Turn2 (bit 5) and FlipFlap2 (bit 6) are kept.
+            ' Example: 0x63 set to 4 becomes 0x64.
+            playerDataBAL(149) = CByte(playerDataBAL(149) - playerDataBAL(149) Mod 8 + value)
         End Set
     End Property
 
@@ -2564,7 +2563,7 @@ Public Class PlayerBAL_Now
     End Property
 
     ''' <summary>
-    ''' Bit 5 of byte 149; a Reputation2 write clears it.
+    ''' Bit 5 of byte 149.
     ''' </summary>
     Property Cruyff_Turn2() As Boolean
         Get
