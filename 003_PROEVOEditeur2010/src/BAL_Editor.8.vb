@@ -149,8 +149,9 @@ Partial Public Class BAL_Editor
                     Next
                 End If
             End If
-            ' The hair combo and hair lookup depend on the linked face flag.
-            If plBALNow.HasLinkedFace2 = True Then
+            ' The hair lookup depends on the linked hair flag; an unlinked hair shows "None", and its
+            ' combo stays open while the face is linked.
+            If plBALNow.HasLinkedHair2 = True Then
                 ComboBoxSpecialHair.Enabled = True
                 If Not My.Settings.PathKitserver = "" Then
                     Dim Dossier As String = ""
@@ -174,7 +175,7 @@ Partial Public Class BAL_Editor
                     End If
                 End If
             Else
-                ComboBoxSpecialHair.Enabled = False
+                ComboBoxSpecialHair.Enabled = plBALNow.HasLinkedFace2
                 TextBoxBinHair.Text = "None"
             End If
         Else
