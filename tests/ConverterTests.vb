@@ -137,7 +137,8 @@ Public Class ConverterTests
         Assert.Equal(75D, C(f, "NUDDefense").Value)
         ' 51 + eight ratings (sum 98) / 4 = 75.5, rounded half to even.
         Assert.Equal(76D, C(f, "NUDTechGB").Value)
-        Assert.Equal(91D, C(f, "NUDReac").Value)
+        ' 51 + Anticipation 18 x 1.5 + Decisions 10 x 0.5; the average of the two, 14, adds nothing.
+        Assert.Equal(83D, C(f, "NUDReac").Value)
         Assert.Equal("ITALY", C(f, "ComboNation").SelectedItem)
         Assert.True(C(f, "CheckBoxGK").Checked)
         Assert.True(C(f, "CheckBoxGBTab").Checked And C(f, "CheckBoxGB1vs1").Checked And C(f, "CheckBoxReflexe").Checked)

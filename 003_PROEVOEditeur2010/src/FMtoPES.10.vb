@@ -47,11 +47,11 @@ Partial Public Class FMtoPES
 
         ' Réaction
 
-        Dim tabReac() As Integer = {CInt(TextBoxAnticipation.Text)}
-        ' Decisions adds half its value but is not in tabReac, so only Anticipation goes to
-        ' MOYENNE and the SI terms. Math.Round sends .5 to the even integer. If the SI terms sum
-        ' to a whole number, Anticipation 13 with Decisions 2 gives 71.5 and rounds to 72, and
-        ' with Decisions 4 gives 72.5 and also rounds to 72.
+        Dim tabReac() As Integer = {CInt(TextBoxAnticipation.Text), CInt(TextBoxDecisions.Text)}
+        ' Decisions adds half its value, and the SI terms test the average of both ratings.
+        ' Math.Round sends .5 to the even integer. If the SI terms sum to a whole number,
+        ' Anticipation 13 with Decisions 2 gives 71.5 and rounds to 72, and with Decisions 4 gives
+        ' 72.5 and also rounds to 72.
         NUDReac.Value = Math.Round(51 + CInt(TextBoxAnticipation.Text) * 1.5 + CInt(TextBoxDecisions.Text) * 0.5 + SI(MOYENNE(tabReac), 14.49F, 2, 0) + SI(MOYENNE(tabReac), 15.49F, 2, 0) + SI(MOYENNE(tabReac), 16.49F, 2, 0) + SI(MOYENNE(tabReac), 17.49F, 2, 0), 0)
 
         ' Agilite

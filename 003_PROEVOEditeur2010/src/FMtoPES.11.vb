@@ -39,9 +39,9 @@ Partial Public Class FMtoPES
         Dim tableauAcceler() As Integer = {TextBoxAcceleration.Text}
         NUDAccel.Value = Math.Round(51 + (CInt(TextBoxAcceleration.Text) * 2) + SI(MOYENNE(tableauAcceler), 14.49, 2, 0) + SI(MOYENNE(tableauAcceler), 15.49, 2, 0) + SI(MOYENNE(tableauAcceler), 16.49, 2, 0) + SI(MOYENNE(tableauAcceler), 17.49, 2, 0), 0)
 
-        ' The array holds only Anticipation, so the four SI terms look at Anticipation alone,
-        ' while Decisions counts only through its 0.5 weight in the sum.
-        Dim tableauReac() As Integer = {TextBoxAnticipation.Text}
+        ' The four SI terms look at the average of Anticipation and Decisions, as in the other
+        ' formulas.
+        Dim tableauReac() As Integer = {TextBoxAnticipation.Text, TextBoxDecisions.Text}
         ' 1.5a + 0.5d ends in .5 whenever a + d is odd, and Math.Round with no rounding mode
         ' rounds a half to the even neighbour. For example, 51 + 16.5 + 5 = 72.5 rounds to 72, not
         ' 73, if the SI terms add only whole numbers.
