@@ -541,7 +541,7 @@ Partial Public Class FIFAtoPES
         ' ComboCotePref.Enabled as it was.
         Select Case MyString
             Case "GK" : ComboSelect = 0 : ComboCotePref.Enabled = False
-            Case "SWP" : ComboSelect = 2 : ComboCotePref.Enabled = False
+            Case "SWP", "CWP" : ComboSelect = 2 : ComboCotePref.Enabled = False
             Case "CB" : ComboSelect = 1 : ComboCotePref.Enabled = False
             Case "SB" : ComboSelect = 16 : ComboCotePref.Enabled = True
             Case "DMF" : ComboSelect = 5 : ComboCotePref.Enabled = False
@@ -565,10 +565,9 @@ Partial Public Class FIFAtoPES
         End Select
     End Sub
     Private Sub TextBoxCorners_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBoxCorners.TextChanged
-        ' Text must hold a number. CInt throws InvalidCastException on an empty or non-numeric
-        ' text, so clearing the box fails here. A text such as "12.5" is rounded half to even,
-        ' giving 12.
-        Dim TextCorners As Integer = CInt(TextBoxCorners.Text)
+        ' Empty or non-numeric text does not parse and leaves the previous ForeColor.
+        Dim TextCorners As Integer
+        If Not Integer.TryParse(TextBoxCorners.Text, TextCorners) Then Return
         ' Bands are 16 to 20 Blue, 11 to 15 DarkBlue, 6 to 10 Gray and 1 to 5 LightGray. Zero,
         ' negatives and values above 20 match no branch and keep the previous ForeColor.
         If TextCorners >= 16 And TextCorners <= 20 Then
