@@ -63,7 +63,7 @@ Public Class ChantsRelink
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim dlg As New FolderBrowserDialog
         dlg.SelectedPath = "D:\Mes documents\- V1 Patch 2009\Sounds\Karel\chants pes09"
-        dlg.ShowDialog()
+        If dlg.ShowDialog() = DialogResult.Cancel Then Exit Sub
         path = dlg.SelectedPath
 
         TextBox1.Text = ""
