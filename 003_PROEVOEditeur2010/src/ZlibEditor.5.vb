@@ -183,8 +183,8 @@ Partial Public Class ZlibEditor
             Case "Zlib High Compressed File"
                 Label9.Text = "Zlib High Compressed File"
                 Label10.Text = "Size : " & IMG_Explorer.GetDisplayBytes(Me.SubFile_Niveau_2.Length)
-                Label11.Text = "Compressed : " & IMG_Explorer.GetDisplayBytes(BitConverter.ToUInt32(Me.SubFile_Niveau_2, 8))
-                Label12.Text = "Decompressed : " & IMG_Explorer.GetDisplayBytes(BitConverter.ToUInt32(Me.SubFile_Niveau_2, 12))
+                Label11.Text = "Compressed : " & IMG_Explorer.GetDisplayBytes(Me.SubFile_Niveau_2.Length)
+                Label12.Text = "Decompressed : " & IMG_Explorer.GetDisplayBytes(Me.Unz_SubFile_Niveau_2.Length)
                 Label16.Text = "Subfiles : " & BitConverter.ToUInt32(Me.Unz_SubFile_Niveau_2, 0)
 
             Case "Texture File"
