@@ -542,10 +542,10 @@ Partial Public Class IMG_Explorer
             index = CLng(tableOpenIMGFile.Rows(sel_bin)("Offset"))
             taille = ReadableLength(index, CLng(tableOpenIMGFile.Rows(sel_bin)("Taille")), inputStream.Length)
             ' VB array bounds are upper indices, so New Byte(taille - 1) holds taille bytes. For
-            ' an empty entry, New Byte(0) makes a one-byte zero buffer, so previews and exports of
-            ' empty entries hold a single zero byte.
+            ' an empty entry, New Byte(-1) makes an empty buffer, so exports of empty entries are
+            ' empty too.
             If taille = 0 Then
-                asubFile_Niveau0 = New Byte(taille) {}
+                asubFile_Niveau0 = New Byte(-1) {}
             Else
                 asubFile_Niveau0 = New Byte((taille - 1)) {}
             End If
