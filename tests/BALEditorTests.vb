@@ -191,6 +191,15 @@ Public Class BALEditorTests
         Assert.Equal(72D, form.NumericUpDown13.Value)
         Assert.True(form.CheckBoxMarseilleRoulette.Checked)
         Assert.Equal("Callname 2", form.ComboBoxCommentaire.Text)
+        ' Each save writes the face mode, Special again with its linked hair.
+        form.ComboBoxFaceMode.Text = "Build"
+        Run(form, "SaveToolStripMenuItem_Click")
+        form.ComboBoxFaceMode.Text = "Special"
+        Run(form, "SaveToolStripMenuItem_Click")
+        form.Close()
+        form = Opened(path)
+        Assert.Equal("Special", form.ComboBoxFaceMode.Text)
+        Assert.Equal("3837", form.ComboBoxSpecialHair.Text)
         form.Close()
     End Sub
 

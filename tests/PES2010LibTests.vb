@@ -84,6 +84,9 @@ Public Class PES2010LibTests
         team.TeamName2 = "Glasgow"
         Assert.Equal("Glasgow", team.TeamName2)
         Assert.Equal("Celtic", team.TeamName)
+        ' A name of 40 UTF-8 bytes keeps the 14 whole characters that fit in the slot.
+        team.TeamName2 = New String("é"c, 20)
+        Assert.Equal(New String("é"c, 14), team.TeamName2)
         Assert.Empty(ChangedOutside(before, r, 74, 29))
     End Sub
 

@@ -149,10 +149,10 @@ Public Class ZlibImgTests
         adx(0) = &H80 : adx(3) = &H20
         Encoding.ASCII.GetBytes("CRI").CopyTo(adx, &H21)
         Encoding.ASCII.GetBytes("info at 2C here").CopyTo(adx, &H2C)
-        Dim form As IMG_Explorer = OpenImg(Img("types.img", wesys(1, 0), wesys(0, 0), wesys(0, 1), wesys(1, 1), wesys(2, 1), aix, adx, Encoding.ASCII.GetBytes("@UTF...."), Bare, New Byte() {1, 2, 3, 4, 5, 6, 7, 8}, Nothing), False)
-        Assert.Equal({"Multi Files", "System File", "Packed File", "Packed Multi Files", "System File", "AIX Audio File", "ADX Audio File", "CSB Multi Audio File", "Zlib High Compressed File", "Unknown File", "-"},
+        Dim form As IMG_Explorer = OpenImg(Img("types.img", wesys(1, 0), wesys(0, 0), wesys(0, 1), wesys(1, 1), wesys(2, 1), aix, adx, Encoding.ASCII.GetBytes("@UTF...."), Bare, New Byte() {1, 2, 3, 4, 5, 6, 7, 8}, New Byte() {1, 2, 3}, Nothing), False)
+        Assert.Equal({"Multi Files", "System File", "Packed File", "Packed Multi Files", "System File", "AIX Audio File", "ADX Audio File", "CSB Multi Audio File", "Zlib High Compressed File", "Unknown File", "Unknown File", "-"},
                      form.tableOpenIMGFile.Rows.Cast(Of DataRow).Select(Function(r) r("Type")))
-        Assert.Equal({".bin", ".bin", ".bin", ".bin", ".bin", ".aix", ".adx", ".csb", ".bin", ".unk", ".bin"}, form.tableOpenIMGFile.Rows.Cast(Of DataRow).Select(Function(r) IO.Path.GetExtension(r("Nom"))))
+        Assert.Equal({".bin", ".bin", ".bin", ".bin", ".bin", ".aix", ".adx", ".csb", ".bin", ".unk", ".unk", ".bin"}, form.tableOpenIMGFile.Rows.Cast(Of DataRow).Select(Function(r) IO.Path.GetExtension(r("Nom"))))
         Assert.Equal("3 ADX files", form.tableOpenIMGFile.Rows(5)("OtherInfo"))
         Assert.Equal("info at 2C here", form.tableOpenIMGFile.Rows(6)("OtherInfo"))
         Assert.Equal(20L, form.tableOpenIMGFile.Rows(0)("TailleMax"))
@@ -217,6 +217,9 @@ Public Class ZlibImgTests
         Assert.Equal({"Packed File", "String File", "Multi Files"}, form.tableOpenIMG2File.Rows.Cast(Of DataRow).Select(Function(r) r("Type")))
         Assert.Equal("Packed Multi Files", form.Label14.Text)
         Assert.Equal("Subfiles : 3", form.Label1.Text)
+        ' A file shorter than a WESYS header opens as an unknown file.
+        OpenBin(New Byte() {1, 2, 3})
+        Assert.Equal("Unknown File", form.Label14.Text)
         form.Close()
     End Sub
 
