@@ -23,8 +23,7 @@ Public Class Team10DB
             For i As Integer = 0 To 28
                 teamDBData(i) = 0
             Next
-            Dim charsUsed, bytesUsed As Integer, completed As Boolean
-            System.Text.Encoding.UTF8.GetEncoder().Convert(value.ToCharArray(), 0, value.Length, teamDBData, 0, 29, True, charsUsed, bytesUsed, completed)
+            System.Text.Encoding.UTF8.GetEncoder().Convert(value.ToCharArray(), 0, value.Length, teamDBData, 0, 29, True, 0, 0, False)
         End Set
     End Property
     ''' <summary>
@@ -38,8 +37,7 @@ Public Class Team10DB
             For i As Integer = 74 To 102
                 teamDBData(i) = 0
             Next
-            Dim charsUsed, bytesUsed As Integer, completed As Boolean
-            System.Text.Encoding.UTF8.GetEncoder().Convert(value.ToCharArray(), 0, value.Length, teamDBData, 74, 29, True, charsUsed, bytesUsed, completed)
+            System.Text.Encoding.UTF8.GetEncoder().Convert(value.ToCharArray(), 0, value.Length, teamDBData, 74, 29, True, 0, 0, False)
         End Set
     End Property
 #End Region
