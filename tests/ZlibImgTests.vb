@@ -248,7 +248,7 @@ Public Class ZlibImgTests
         Assert.Equal("Packed File", form.Label3.Text)
         Dim exported As String = IO.Path.Combine(Dir, "level1.bin")
         Answer(DialogResult.OK, exported)
-        Run(form, "ExporterFileToolStripMenuItem_Click")
+        Run(form, "ExportFileToolStripMenuItem_Click")
         Assert.Equal(Packed, IO.File.ReadAllBytes(exported))
         For Each handler In {"ToolStripBtnDecompress_Click", "DecompressFileToolStripMenuItem_Click", "DecompressToolStripMenuItem_Click"}
             Dim unz As String = IO.Path.Combine(Dir, handler & ".unz")

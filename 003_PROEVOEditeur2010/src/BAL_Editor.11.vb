@@ -771,11 +771,9 @@ Partial Public Class BAL_Editor
     End Sub
 
     ''' <summary>
-    ''' The Handles clause, not the method name, decides which checkbox fires this: it is
-    ''' CheckBoxCF, not a control named after the method. CheckBoxCF, CheckBoxSS and CheckBoxWF turn
-    ''' red when ticked.
+    ''' CheckBoxCF, CheckBoxSS and CheckBoxWF turn red when ticked.
     ''' </summary>
-    Private Sub CheckBoxAV_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxCF.CheckedChanged
+    Private Sub CheckBoxCF_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxCF.CheckedChanged
         If (CheckBoxCF.Checked = True) Then
             CheckBoxCF.BackColor = Color.Red
         Else
@@ -788,7 +786,7 @@ Partial Public Class BAL_Editor
     ''' <summary>
     ''' Fired by CheckBoxSS through its Handles clause. Red when ticked, as with CheckBoxCF.
     ''' </summary>
-    Private Sub CheckBoxSA_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxSS.CheckedChanged
+    Private Sub CheckBoxSS_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxSS.CheckedChanged
         If (CheckBoxSS.Checked = True) Then
             CheckBoxSS.BackColor = Color.Red
         Else
@@ -799,7 +797,7 @@ Partial Public Class BAL_Editor
     ''' <summary>
     ''' Fired by CheckBoxWF through its Handles clause. Red when ticked.
     ''' </summary>
-    Private Sub CheckBoxAI_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxWF.CheckedChanged
+    Private Sub CheckBoxWF_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxWF.CheckedChanged
         If (CheckBoxWF.Checked = True) Then
             CheckBoxWF.BackColor = Color.Red
         Else
@@ -811,7 +809,7 @@ Partial Public Class BAL_Editor
     ''' Fired by CheckBoxAMF. CheckBoxAMF, CheckBoxSMF, CheckBoxCMF, CheckBoxWB and CheckBoxDMF
     ''' share green when ticked.
     ''' </summary>
-    Private Sub CheckBoxMO_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxAMF.CheckedChanged
+    Private Sub CheckBoxAMF_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxAMF.CheckedChanged
         If (CheckBoxAMF.Checked = True) Then
             CheckBoxAMF.BackColor = Color.Green
         Else
@@ -819,7 +817,7 @@ Partial Public Class BAL_Editor
         End If
     End Sub
 
-    Private Sub CheckBoxML_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxSMF.CheckedChanged
+    Private Sub CheckBoxSMF_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxSMF.CheckedChanged
         If (CheckBoxSMF.Checked = True) Then
             CheckBoxSMF.BackColor = Color.Green
         Else
@@ -827,7 +825,7 @@ Partial Public Class BAL_Editor
         End If
     End Sub
 
-    Private Sub CheckBoxMC_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxCMF.CheckedChanged
+    Private Sub CheckBoxCMF_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxCMF.CheckedChanged
         If (CheckBoxCMF.Checked = True) Then
             CheckBoxCMF.BackColor = Color.Green
         Else
@@ -835,7 +833,7 @@ Partial Public Class BAL_Editor
         End If
     End Sub
 
-    Private Sub CheckBoxAL_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxWB.CheckedChanged
+    Private Sub CheckBoxWB_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxWB.CheckedChanged
         If (CheckBoxWB.Checked = True) Then
             CheckBoxWB.BackColor = Color.Green
         Else
@@ -843,7 +841,7 @@ Partial Public Class BAL_Editor
         End If
     End Sub
 
-    Private Sub CheckBoxMDf_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxDMF.CheckedChanged
+    Private Sub CheckBoxDMF_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxDMF.CheckedChanged
         If (CheckBoxDMF.Checked = True) Then
             CheckBoxDMF.BackColor = Color.Green
         Else
@@ -855,7 +853,7 @@ Partial Public Class BAL_Editor
     ''' <summary>
     ''' Fired by CheckBoxSB. CheckBoxSB, CheckBoxCB and CheckBoxCWP share blue when ticked.
     ''' </summary>
-    Private Sub CheckBoxAR_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxSB.CheckedChanged
+    Private Sub CheckBoxSB_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxSB.CheckedChanged
         If (CheckBoxSB.Checked = True) Then
             CheckBoxSB.BackColor = Color.Blue
         Else
@@ -863,7 +861,7 @@ Partial Public Class BAL_Editor
         End If
     End Sub
 
-    Private Sub CheckBoxSAC_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxCB.CheckedChanged
+    Private Sub CheckBoxCB_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxCB.CheckedChanged
         If (CheckBoxCB.Checked = True) Then
             CheckBoxCB.BackColor = Color.Blue
         Else
@@ -871,7 +869,7 @@ Partial Public Class BAL_Editor
         End If
     End Sub
 
-    Private Sub CheckBoxLAC_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxCWP.CheckedChanged
+    Private Sub CheckBoxCWP_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxCWP.CheckedChanged
         If (CheckBoxCWP.Checked = True) Then
             CheckBoxCWP.BackColor = Color.Blue
         Else

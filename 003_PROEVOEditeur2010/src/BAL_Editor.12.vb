@@ -10,7 +10,7 @@ Partial Public Class BAL_Editor
     ''' Highlights the goalkeeper box in yellow while ticked and gives it a transparent background
     ''' when cleared; it changes no card count.
     ''' </summary>
-    Private Sub CheckBoxGB_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxGK.CheckedChanged
+    Private Sub CheckBoxGK_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxGK.CheckedChanged
 
         If CheckBoxGK.Checked Then
 
@@ -555,11 +555,9 @@ Partial Public Class BAL_Editor
 
     '*******************************
 
-    Private Sub CheckBoxClassicalRoulette_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxMarseilleRoulette.CheckedChanged
+    Private Sub CheckBoxMarseilleRoulette_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxMarseilleRoulette.CheckedChanged
 
-        ' This handler reads and restyles CheckBoxMarseilleRoulette rather than a box named after
-        ' the handler, so that box's state alone decides which branch runs. Icon on Label771,
-        ' marker Label909.
+        ' Icon on Label771, marker Label909.
         If CheckBoxMarseilleRoulette.Checked Then
 
             CheckBoxMarseilleRoulette.Font = New Font("Arial", 9, FontStyle.Bold)
@@ -621,10 +619,9 @@ Partial Public Class BAL_Editor
 
     '*******************************
 
-    Private Sub CheckBoxSpecialStepOver_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxQuickScissors.CheckedChanged
+    Private Sub CheckBoxQuickScissors_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxQuickScissors.CheckedChanged
 
-        ' This handler reads and restyles CheckBoxQuickScissors, so that box's state alone decides
-        ' the branch. Icon on Label767, marker Label904.
+        ' Icon on Label767, marker Label904.
         If CheckBoxQuickScissors.Checked Then
 
             CheckBoxQuickScissors.Font = New Font("Arial", 9, FontStyle.Bold)
@@ -654,10 +651,9 @@ Partial Public Class BAL_Editor
 
     '*******************************
 
-    Private Sub CheckBoxChipBall_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxScooping.CheckedChanged
+    Private Sub CheckBoxScooping_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxScooping.CheckedChanged
 
-        ' This handler reads and restyles CheckBoxScooping, so that box's state alone decides the
-        ' branch. Icon on Label766, marker Label906.
+        ' Icon on Label766, marker Label906.
         If CheckBoxScooping.Checked Then
 
             CheckBoxScooping.Font = New Font("Arial", 9, FontStyle.Bold)

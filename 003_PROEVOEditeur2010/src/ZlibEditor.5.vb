@@ -306,7 +306,7 @@ Partial Public Class ZlibEditor
         End If
     End Sub
 
-    Private Sub ExporterFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExportFileToolStripMenuItem.Click
+    Private Sub ExportFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExportFileToolStripMenuItem.Click
         Dim saveFile As New SaveFileDialog
         With saveFile
             .InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments
