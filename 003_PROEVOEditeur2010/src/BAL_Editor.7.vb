@@ -437,10 +437,10 @@ Partial Public Class BAL_Editor
         plBALNow.UniformSleeves2 = ComboBoxUniSleeves.SelectedIndex
 
         ' Inject data in src
-        Buffer.BlockCopy(playerBALStart, 0, srcBAL, Offset_Player_Datas_Start, 220)
+        Buffer.BlockCopy(playerBALStart, 0, srcBAL, Offset_Player_Datas_Start, Editeur.Size_Player_Record)
         ' Both blocks must hold every edit before these copies run, because each copy takes its
         ' 220 bytes as they stand now and places them at that block's own offset in srcBAL.
-        Buffer.BlockCopy(playerBALNow, 0, srcBAL, Offset_Player_Datas_Now, 220)
+        Buffer.BlockCopy(playerBALNow, 0, srcBAL, Offset_Player_Datas_Now, Editeur.Size_Player_Record)
 
         ' Passing False overwrites the file instead of appending. The whole buffer, including both
         ' blocks just copied in, goes to PathSaveBAL.

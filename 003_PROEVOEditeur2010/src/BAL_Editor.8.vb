@@ -22,17 +22,17 @@ Partial Public Class BAL_Editor
         srcBAL = System.IO.File.ReadAllBytes(filename)
         dataBAL.DataBAL = srcBAL
         'On clone la zone Joueur
-        playerBALNow = New Byte(219) {}
-        ' New Byte(219) holds 220 bytes. BlockCopy throws ArgumentException if the file is shorter
-        ' than the offset plus 220.
-        Buffer.BlockCopy(srcBAL, Offset_Player_Datas_Now, playerBALNow, 0, 220)
+        playerBALNow = New Byte(Editeur.Size_Player_Record - 1) {}
+        ' The block holds Size_Player_Record (220) bytes. BlockCopy throws ArgumentException if the
+        ' file is shorter than the offset plus 220.
+        Buffer.BlockCopy(srcBAL, Offset_Player_Datas_Now, playerBALNow, 0, Editeur.Size_Player_Record)
         'On affecte la class playerdata avec le clone de la zone joueur
         plBALNow.playerDataBAL = playerBALNow
         'On clone la zone Joueur
-        playerBALStart = New Byte(219) {}
+        playerBALStart = New Byte(Editeur.Size_Player_Record - 1) {}
         ' The start block is copied into its own array, so plBALStart and plBALNow never share a
         ' buffer.
-        Buffer.BlockCopy(srcBAL, Offset_Player_Datas_Start, playerBALStart, 0, 220)
+        Buffer.BlockCopy(srcBAL, Offset_Player_Datas_Start, playerBALStart, 0, Editeur.Size_Player_Record)
         'On affecte la class playerdata avec le clone de la zone joueur
         plBALStart.playerDataBALStart = playerBALStart
 

@@ -32,8 +32,8 @@ Partial Public Class BAL_Editor
 
         ' Only the first 220 bytes of source are used, so source must hold at least 220 bytes or
         ' BlockCopy throws. The copy gives plBALNow its own buffer rather than the caller's array.
-        playerBALNow = New Byte((220) - 1) {}
-        Buffer.BlockCopy(source, 0, playerBALNow, 0, 220)
+        playerBALNow = New Byte(Editeur.Size_Player_Record - 1) {}
+        Buffer.BlockCopy(source, 0, playerBALNow, 0, Editeur.Size_Player_Record)
         plBALNow.playerDataBAL = playerBALNow
 
         TextNom.Text = plBALNow.PlayerName22
