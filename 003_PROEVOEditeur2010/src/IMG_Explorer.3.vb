@@ -11,11 +11,8 @@ Partial Public Class IMG_Explorer
 
     Private Sub Read_IMG(ByVal imgFileName As String)
         Dim Offset0 As Long
-        Dim Offset1 As Long
         Dim Size0 As Int64
         Dim displaySize As Int64
-        Dim Lenght As Long
-        Dim str As Boolean = True
         Dim columnOpenIMGFile As DataColumn
 
         Dim LoadIMGtableinfo As Boolean = False
@@ -237,7 +234,7 @@ Partial Public Class IMG_Explorer
                         If LoadIMGtableinfo = False Then
                             rowOpenIMGFile("Description") = ""
 
-                        ElseIf LoadIMGtableinfo = str Then
+                        Else
                             rowOpenIMGFile("Description") = ModuleBase.LireINI4(Filename_IMG, CStr(i), Application.StartupPath & "\PES2010.dat")
 
                         End If
@@ -402,7 +399,7 @@ Partial Public Class IMG_Explorer
                         If LoadIMGtableinfo = False Then
                             rowOpenIMGFile("Description") = ""
 
-                        ElseIf LoadIMGtableinfo = str Then
+                        Else
                             rowOpenIMGFile("Description") = ModuleBase.LireINI4(Filename_IMG, CStr(i), Application.StartupPath & "\PES2010.dat")
                         End If
 
