@@ -69,14 +69,14 @@ Partial Public Class IMG_Explorer
             If EntryCount > MaxEntries Then
                 EntryCount = MaxEntries
             End If
-            Dim MaxSubFIle As Integer = CInt(EntryCount)
-            NB_Subfile = MaxSubFIle
+            Dim MaxSubFile As Integer = CInt(EntryCount)
+            NB_Subfile = MaxSubFile
 
-            ' The loop runs one step past the last entry. Steps 0 to MaxSubFIle - 1 each add one
-            ' row and one list item. The final step (Case MaxSubFIle) adds nothing and only sets
+            ' The loop runs one step past the last entry. Steps 0 to MaxSubFile - 1 each add one
+            ' row and one list item. The final step (Case MaxSubFile) adds nothing and only sets
             ' TailleMax of the last row. So table row i and list item i both describe entry i.
-            For i = 0 To If(MaxSubFIle = 0, -1, MaxSubFIle)
-                ToolStripProgressBar1.Maximum = MaxSubFIle
+            For i = 0 To If(MaxSubFile = 0, -1, MaxSubFile)
+                ToolStripProgressBar1.Maximum = MaxSubFile
                 rowOpenIMGFile = tableOpenIMGFile.NewRow
 
                 Dim FileName As String = ""
@@ -260,7 +260,7 @@ Partial Public Class IMG_Explorer
                         itm.SubItems.Add(otherinfo)
                         ListViewIMG.Items.Add(itm)
 
-                    Case 1 To MaxSubFIle - 1
+                    Case 1 To MaxSubFile - 1
                         ' Reading the previous entry's data moved the stream, so this returns to
                         ' the table: entry i sits at 8 + i * 8. For example, entry 3 is read at
                         ' byte 32.
@@ -420,7 +420,7 @@ Partial Public Class IMG_Explorer
                         itm.SubItems.Add(otherinfo)
                         ListViewIMG.Items.Add(itm)
 
-                    Case MaxSubFIle
+                    Case MaxSubFile
 
                         ' The last entry's TailleMax runs to the end of the file. For example, a
                         ' 1,000,000-byte file whose last offset is 950,000 gives 50,000.
