@@ -1,4 +1,0 @@
-Partial Public Class FIFAtoPES
-    Inherits System.Windows.Forms.Form
-
-End Class

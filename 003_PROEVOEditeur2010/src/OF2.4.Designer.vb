@@ -1,4 +1,0 @@
-Partial Class OF2
-    Inherits System.Windows.Forms.Form
-
-End Class
