@@ -10,9 +10,10 @@ Public Class ConverterTests
     Private Const Membres As BindingFlags = BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic
 
     ''' <summary>
-    ''' Three players in the row layout the forms read (FIFAtoPES.5.vb): 0 Index, 1 LastName,
-    ''' 2 FirstName, 3 Age, 4 Nationality, 5 Club, 6 height, 7 weight, 8-80 ratings (62-77 the
-    ''' positions, named as the position filter reads them), 81 date of birth, 82 nickname, 83 number.
+    ''' Three players in the row layout the forms read (FIFAtoPES.SelectedPlayer.vb): 0 Index,
+    ''' 1 LastName, 2 FirstName, 3 Age, 4 Nationality, 5 Club, 6 height, 7 weight, 8-80 ratings
+    ''' (62-77 the positions, named as the position filter reads them), 81 date of birth,
+    ''' 82 nickname, 83 number.
     ''' </summary>
     Private Shared Function Joueurs() As DataSet
         Dim t As New DataTable
