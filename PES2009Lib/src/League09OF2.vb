@@ -14,12 +14,7 @@ Public Class League09OF2
             For i As Integer = 76 To 105
                 LeagueData2(i) = &H0
             Next
-            Dim NameBytes As Byte() = Text.Encoding.UTF8.GetBytes(value)
-            Dim NameLength As Integer = Math.Min(NameBytes.Length, 30)
-            Do While NameLength > 0 AndAlso NameLength < NameBytes.Length AndAlso (NameBytes(NameLength) And &HC0) = &H80
-                NameLength -= 1
-            Loop
-            Array.Copy(NameBytes, 0, LeagueData2, 76, NameLength)
+            Text.Encoding.UTF8.GetEncoder().Convert(value.ToCharArray(), 0, value.Length, LeagueData2, 76, 30, True, 0, 0, False)
         End Set
     End Property
 

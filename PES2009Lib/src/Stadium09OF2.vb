@@ -15,12 +15,8 @@ Public Class Stadium09OF2
             For i As Integer = 97 To 126
                 StadiumData2(i) = &H0
             Next
-            Dim NameLength As Integer = value.Length
-            While Text.Encoding.UTF8.GetByteCount(value.Substring(0, NameLength)) > 30
-                NameLength -= 1
-            End While
             ' &H61 is offset 97, the field's first byte.
-            Text.Encoding.UTF8.GetBytes(value, 0, NameLength, StadiumData2, &H61)
+            Text.Encoding.UTF8.GetEncoder().Convert(value.ToCharArray(), 0, value.Length, StadiumData2, &H61, 30, True, 0, 0, False)
         End Set
     End Property
 End Class

@@ -19,12 +19,7 @@ Public Class Balls10
             Next
 
             'Add the string
-            Dim bytes As Byte() = System.Text.Encoding.UTF8.GetBytes(value)
-            Dim n As Integer = Math.Min(bytes.Length, 64)
-            While n > 0 AndAlso n < bytes.Length AndAlso (bytes(n) And &HC0) = &H80
-                n -= 1
-            End While
-            Array.Copy(bytes, 0, BallsData, 0, n)
+            System.Text.Encoding.UTF8.GetEncoder().Convert(value.ToCharArray(), 0, value.Length, BallsData, 0, 64, True, 0, 0, False)
         End Set
     End Property
     Public Property ID() As Integer

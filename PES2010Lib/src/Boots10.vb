@@ -19,12 +19,7 @@ Public Class Boots10
             Next
 
             'Add the string
-            Dim nameBytes As Byte() = System.Text.Encoding.UTF8.GetBytes(value)
-            Dim count As Integer = Math.Min(nameBytes.Length, 64)
-            Do While count > 0 AndAlso count < nameBytes.Length AndAlso (nameBytes(count) And &HC0) = &H80
-                count -= 1
-            Loop
-            Array.Copy(nameBytes, 0, BootsData, 0, count)
+            System.Text.Encoding.UTF8.GetEncoder().Convert(value.ToCharArray(), 0, value.Length, BootsData, 0, 64, True, 0, 0, False)
         End Set
     End Property
 

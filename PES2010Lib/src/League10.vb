@@ -17,12 +17,7 @@ Public Class League10
             Next
 
             'Add the string
-            Dim bytes As Byte() = System.Text.Encoding.UTF8.GetBytes(value)
-            Dim count As Integer = Math.Min(bytes.Length, 30)
-            While count > 0 AndAlso count < bytes.Length AndAlso (bytes(count) And &HC0) = &H80
-                count -= 1
-            End While
-            Array.Copy(bytes, 0, LeagueData, 76, count)
+            System.Text.Encoding.UTF8.GetEncoder().Convert(value.ToCharArray(), 0, value.Length, LeagueData, 76, 30, True, 0, 0, False)
         End Set
     End Property
     Public Property ActivationName() As Boolean
