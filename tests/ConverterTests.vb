@@ -10,9 +10,10 @@ Public Class ConverterTests
     Private Const Membres As BindingFlags = BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic
 
     ''' <summary>
-    ''' Three players in the row layout the forms read (FIFAtoPES.5.vb): 0 Index, 1 LastName,
-    ''' 2 FirstName, 3 Age, 4 Nationality, 5 Club, 6 height, 7 weight, 8-80 ratings (62-77 the
-    ''' positions, named as the position filter reads them), 81 date of birth, 82 nickname, 83 number.
+    ''' Three players in the row layout the forms read (FIFAtoPES.SelectedPlayer.vb): 0 Index,
+    ''' 1 LastName, 2 FirstName, 3 Age, 4 Nationality, 5 Club, 6 height, 7 weight, 8-80 ratings
+    ''' (62-77 the positions, named as the position filter reads them), 81 date of birth,
+    ''' 82 nickname, 83 number.
     ''' </summary>
     Private Shared Function Joueurs() As DataSet
         Dim t As New DataTable
@@ -137,7 +138,8 @@ Public Class ConverterTests
         Assert.Equal(75D, C(f, "NUDDefense").Value)
         ' 51 + eight ratings (sum 98) / 4 = 75.5, rounded half to even.
         Assert.Equal(76D, C(f, "NUDTechGB").Value)
-        Assert.Equal(91D, C(f, "NUDReac").Value)
+        ' 51 + Anticipation 18 x 1.5 + Decisions 10 x 0.5; the average of the two, 14, adds nothing.
+        Assert.Equal(83D, C(f, "NUDReac").Value)
         Assert.Equal("ITALY", C(f, "ComboNation").SelectedItem)
         Assert.True(C(f, "CheckBoxGK").Checked)
         Assert.True(C(f, "CheckBoxGBTab").Checked And C(f, "CheckBoxGB1vs1").Checked And C(f, "CheckBoxReflexe").Checked)
