@@ -98,6 +98,8 @@ Public Class PES2009LibTests
         Assert.Equal({"Premier League", "False", "Delle Alpi"}, {league.LeagueName, CStr(league.ActivationName), stadium.StadiumName})
         league.LeagueName = "Liga" : league.ActivationName = True : stadium.StadiumName = "Olimpico"
         Assert.Equal({"Liga", "True", "Olimpico"}, {league.LeagueName, CStr(league.ActivationName), stadium.StadiumName})
+        league.LeagueName = New String("é"c, 20) : stadium.StadiumName = New String("é"c, 20)
+        Assert.Equal({New String("é"c, 15), New String("é"c, 15)}, {league.LeagueName, stadium.StadiumName})
         Assert.Empty(ChangedOutside(lBefore, l, 76, 30, 152, 1))
         Assert.Equal(Filled(128).Take(97), s.Take(97))
 

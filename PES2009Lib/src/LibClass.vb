@@ -1056,10 +1056,10 @@ Public Class Stadium09
                 StadiumData(t) = 0
             Next
             ' The field size counts bytes, not characters. Letters outside ASCII take two to
-            ' four bytes each, and only the first 30 bytes are read back. A Nothing value
-            ' throws here, after the field has already been cleared. An empty string leaves
-            ' the field all zero.
-            System.Text.Encoding.UTF8.GetBytes(Value, 0, Value.Length, StadiumData, 97)
+            ' four bytes each, so only the whole characters that fit in the 30 bytes are
+            ' written. A Nothing value throws here, after the field has already been cleared.
+            ' An empty string leaves the field all zero.
+            System.Text.Encoding.UTF8.GetEncoder().Convert(Value.ToCharArray(), 0, Value.Length, StadiumData, 97, 30, True, 0, 0, False)
         End Set
     End Property
 End Class
@@ -1084,9 +1084,9 @@ Public Class League09
             For t = 76 To 105
                 LeagueData(t) = 0
             Next
-            ' As with StadiumName, the name is measured in bytes, and a Nothing value throws
-            ' after the field has been cleared.
-            System.Text.Encoding.UTF8.GetBytes(Value, 0, Value.Length, LeagueData, 76)
+            ' As with StadiumName, the name is cut at the last whole character that fits in the
+            ' 30 bytes, and a Nothing value throws after the field has been cleared.
+            System.Text.Encoding.UTF8.GetEncoder().Convert(Value.ToCharArray(), 0, Value.Length, LeagueData, 76, 30, True, 0, 0, False)
         End Set
     End Property
     ' 153
