@@ -165,8 +165,8 @@ Public Class ConverterTests
         IO.File.WriteAllText(IO.Path.Combine(dossier, "FM09DB9.0.2.mdb"), "")
         IO.File.WriteAllText(IO.Path.Combine(dossier, "FM09DB9.0.3.mdb"), "")
         Dim f As New FMtoPES
-        ' No table: the worker stops at once instead of reaching OleDb.
-        f.DataSet1 = New DataSet
+        ' A worker with no handlers: the form's own would reach OleDb on its thread.
+        GetType(FMtoPES).GetField("_BackgroundWorker1", Membres).SetValue(f, New ComponentModel.BackgroundWorker)
         Dim e As Exception = Record.Exception(Sub() Clic(f, "BtnLoadFMDatabase903_Click", f.BtnLoadFMDatabase902))
         IO.Directory.Delete(dossier, True)
         Assert.EndsWith("Data source=" & Application.StartupPath & "\FM09\FM09DB9.0.2.mdb", GetType(FMtoPES).GetField("ParamConnexion", Membres).GetValue(f))

@@ -40,6 +40,7 @@ Partial Public Class FIFAtoPES
             cn.Open()
         Catch ex As Exception
             MessageBox.Show((ex.Message))
+            Exit Sub
         End Try
 
         Dim dr2 As OleDbDataReader = cmd.ExecuteReader
@@ -76,16 +77,13 @@ Partial Public Class FIFAtoPES
 #Region "Create DataSet"
 
     Private Sub BackgroundWorker1_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
-        ' The old table is cleared before DataSet1 is replaced. If GenererDataSet903 throws,
-        ' DataSet1 keeps that emptied table, so every view built from it afterwards is empty.
-        DataSet1.Tables(0).Clear()
+        ' The new DataSet goes to RunWorkerCompleted, which replaces DataSet1 on the form's
+        ' thread, so no sort, filter or search reads it while it changes.
         Try
-            DataSet1 = GenererDataSet903("select * from Players")
+            e.Result = GenererDataSet903("select * from Players")
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Erreur...")
         End Try
-        vuetriee = New DataView(DataSet1.Tables(0))
-        Show_Tables.DataGridView1.DataSource = DataSet1.Tables(0)
 
     End Sub
 
@@ -93,9 +91,16 @@ Partial Public Class FIFAtoPES
     End Sub
 
     ''' <summary>
-    ''' This runs on the thread that called RunWorkerAsync, so the dialog can be updated here.
+    ''' This runs on the thread that called RunWorkerAsync, so the dialog and DataSet1 can be
+    ''' updated here.
     ''' </summary>
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        ' The old table is cleared before DataSet1 is replaced. If GenererDataSet903 threw,
+        ' DataSet1 keeps that emptied table, so every view built from it afterwards is empty.
+        DataSet1.Tables(0).Clear()
+        If e.Result IsNot Nothing Then DataSet1 = CType(e.Result, DataSet)
+        vuetriee = New DataView(DataSet1.Tables(0))
+        Show_Tables.DataGridView1.DataSource = DataSet1.Tables(0)
         Dialog1.Label1.Text = "Done !"
         Dialog1.OK_Button.Visible = True
     End Sub

@@ -30,7 +30,7 @@ Partial Public Class FMtoPES
             Exit Sub
         End If
 
-        ' The worker fills DataSet1 on a background thread while the loop below fills ListView1
+        ' The worker reads DataSet1's rows on a background thread while the loop below fills ListView1
         ' through its own reader, so the same file is opened by two connections at once.
         ParamConnexion = "Provider=Microsoft.Jet.OLEDB.4.0;Data source=" & FM903database
         BackgroundWorker1.RunWorkerAsync()
@@ -69,6 +69,7 @@ Partial Public Class FMtoPES
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+            Exit Sub
         End Try
 
         myReader = read_data.ExecuteReader()
@@ -107,22 +108,17 @@ Partial Public Class FMtoPES
     End Sub
 
     Private Sub BackgroundWorker1_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
-        DataSet1.Tables(0).Clear()
         Try
 
             ' The sort, filter and search routines all build their views from DataSet1.Tables(0),
-            ' so they see the database only after this call has replaced DataSet1.
-            DataSet1 = GenererDataSet903("select * from FM09DB")
+            ' so they see the database only after RunWorkerCompleted, on the form's thread, has
+            ' replaced DataSet1 with this result.
+            e.Result = GenererDataSet903("select * from FM09DB")
 
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Erreur...")
         End Try
-
-        '(cette DataView sert à gérer les tris )
-        vuetriee = New DataView(DataSet1.Tables(0))
-
-        Show_Tables.DataGridView1.DataSource = DataSet1.Tables(0)
     End Sub
 
     Private Sub BackgroundWorker1_ProgressChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs) Handles BackgroundWorker1.ProgressChanged
@@ -130,6 +126,13 @@ Partial Public Class FMtoPES
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        DataSet1.Tables(0).Clear()
+        If e.Result IsNot Nothing Then DataSet1 = CType(e.Result, DataSet)
+
+        '(cette DataView sert à gérer les tris )
+        vuetriee = New DataView(DataSet1.Tables(0))
+
+        Show_Tables.DataGridView1.DataSource = DataSet1.Tables(0)
         Dialog1.Label1.Text = "Done !"
         Dialog1.OK_Button.Visible = True
     End Sub
