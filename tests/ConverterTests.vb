@@ -96,6 +96,17 @@ Public Class ConverterTests
     End Sub
 
     <Theory, InlineData(GetType(FIFAtoPES)), InlineData(GetType(FMtoPES))>
+    Public Sub SortAgeAndSearchListNothingBeforeADatabaseIsLoaded(type As Type)
+        Dim f As Form = CType(Activator.CreateInstance(type), Form)
+        f.Show()
+        C(f, "ComboBox1").SelectedIndex = 2
+        C(f, "NUDMinimumAge").Value = 20
+        Clic(f, "ButtonSearch_Click")
+        Assert.Equal("", Liste(f, "ListView1"))
+        f.Close()
+    End Sub
+
+    <Theory, InlineData(GetType(FIFAtoPES)), InlineData(GetType(FMtoPES))>
     Public Sub SearchesByLastName(type As Type)
         Dim f As Form = Ouvrir(type)
         C(f, "TextBoxName3").Text = "Zid*"

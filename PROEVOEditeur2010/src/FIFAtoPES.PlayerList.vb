@@ -112,6 +112,8 @@ Partial Public Class FIFAtoPES
 
     ' Recherche Joueur en fonction du mode de tri ou de la position
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
+        ' Before a database is loaded, DataSet1's table has no player columns to sort or filter.
+        If Not DataSet1.Tables(0).Columns.Contains("LastName") Then Exit Sub
         ' The indices 0 to 4 here must match the ones in ComboSelec_SelectedIndexChanged and
         ' NUDMinimumAge_ValueChanged.
         Dim SelectedIndex As Integer = ComboBox1.SelectedIndex
@@ -497,6 +499,7 @@ Partial Public Class FIFAtoPES
     End Sub
 
     Private Sub NUDMinimumAge_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles NUDMinimumAge.ValueChanged
+        If Not DataSet1.Tables(0).Columns.Contains("LastName") Then Exit Sub
         ' With nothing chosen in ComboBox1 (index -1), changing the age does not refresh the list.
         Select Case ComboBox1.SelectedIndex
             Case 0
@@ -517,6 +520,7 @@ Partial Public Class FIFAtoPES
     ''' previous view left them.
     ''' </summary>
     Private Sub ButtonSearch_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonSearch.Click
+        If Not DataSet1.Tables(0).Columns.Contains("LastName") Then Exit Sub
         ListView1.Items.Clear()
         Dim Recherche As String = TextBoxName3.Text
         vuetriee = New DataView(DataSet1.Tables(0))

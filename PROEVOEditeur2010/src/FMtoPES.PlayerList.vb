@@ -137,6 +137,8 @@ Partial Public Class FMtoPES
         Dialog1.OK_Button.Visible = True
     End Sub
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
+        ' Before a database is loaded, DataSet1's table has no player columns to sort or filter.
+        If Not DataSet1.Tables(0).Columns.Contains("LastName") Then Exit Sub
 
         Select Case ComboBox1.SelectedIndex
 
@@ -616,6 +618,7 @@ Partial Public Class FMtoPES
     ''' with nothing selected, no Case matches and the list stays as it is.
     ''' </summary>
     Private Sub NUDMinimumAge_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NUDMinimumAge.ValueChanged
+        If Not DataSet1.Tables(0).Columns.Contains("LastName") Then Exit Sub
         Select Case ComboBox1.SelectedIndex
             Case 0
                 TriJoueursParIndex()
@@ -635,6 +638,7 @@ Partial Public Class FMtoPES
     ''' box and import button states unchanged.
     ''' </summary>
     Private Sub ButtonSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSearch.Click
+        If Not DataSet1.Tables(0).Columns.Contains("LastName") Then Exit Sub
         ListView1.Items.Clear()
 
         Dim SearchPlayer As String = TextBoxName3.Text
